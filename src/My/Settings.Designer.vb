@@ -963,6 +963,66 @@ Namespace My
                 Me("GovernoGX") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property GiocoSalvatoX() As Boolean
+            Get
+                Return CType(Me("GiocoSalvatoX"),Boolean)
+            End Get
+            Set
+                Me("GiocoSalvatoX") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property IngleseX() As Boolean
+            Get
+                Return CType(Me("IngleseX"),Boolean)
+            End Get
+            Set
+                Me("IngleseX") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2")>  _
+        Public Property LivelloX() As Integer
+            Get
+                Return CType(Me("LivelloX"),Integer)
+            End Get
+            Set
+                Me("LivelloX") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2")>  _
+        Public Property TipoVittoriaX() As Integer
+            Get
+                Return CType(Me("TipoVittoriaX"),Integer)
+            End Get
+            Set
+                Me("TipoVittoriaX") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property ColoreCulturaX() As Integer
+            Get
+                Return CType(Me("ColoreCulturaX"),Integer)
+            End Get
+            Set
+                Me("ColoreCulturaX") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
