@@ -122,5 +122,66 @@ Public Class Form3
     Public GpVincitore As Integer
     Public PuntiVincitore As Integer
     Public BonusVincitore As Single
+    ' Parti scritte negli altri file di Form3. / Parts written in the other Form3 files.
+    Partial Private Sub CaricaGioco()
+    End Sub
+    Partial Private Sub SalvaGioco()
+    End Sub
+    Partial Private Sub AnnoAstronavi()
+    End Sub
+    Partial Private Sub AnnoRegole()
+    End Sub
+
+    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Inglese = False Then
+            Button1.Text = "ANNO SUCCESSIVO"
+            Button2.Text = "CONSIGLIERE"
+            Button3.Text = "RICERCA E SVILUPPO"
+            Button4.Text = "SALVA IL GIOCO"
+            Label3.Text = "ASTRONAVI"
+            Button9.Text = "COSTRUISCI"
+            Button10.Text = "VIAGGIO DELL'ASTRONAVE SCELTA"
+            Button11.Text = "ESCI"
+        Else
+            Button1.Text = "NEXT YEAR"
+            Button2.Text = "ADVISOR"
+            Button3.Text = "RESEARCH AND DEVELOPMENT"
+            Button4.Text = "SAVE THE GAME"
+            Label3.Text = "SPACESHIPS"
+            Button9.Text = "BUILD"
+            Button10.Text = "VOYAGE OF THE CHOSEN SPACESHIP"
+            Button11.Text = "EXIT"
+        End If
+        If Form1.RadioButton10.Checked Then
+            CaricaGioco()
+        Else
+            NuovaGalassia()
+        End If
+        DisegnaMappa()
+    End Sub
+
+    ''' <summary>Anno successivo: le astronavi, poi le regole dell'anno. / Next year: ships, then the year's rules.</summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Turno += 1
+        AnnoAstronavi()
+        AnnoRegole()
+        DisegnaMappa()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        SalvaGioco()
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        Close()
+    End Sub
+
+    ''' <summary>Crea la galassia dalle scelte di Form1. / Creates the galaxy from Form1's choices.</summary>
+    Public Sub NuovaGalassia()
+    End Sub
+
+    ''' <summary>Disegna la mappa su PictureBox1. / Draws the map on PictureBox1.</summary>
+    Public Sub DisegnaMappa()
+    End Sub
 
 End Class
