@@ -1222,5 +1222,6 @@ invested in the spaceship are not convertible into planetary reserves."
         ' Both fields start at 0, so the first click is resolved as a root choice.
         Ramo = 0
         Nodo = 0
+        AlberoDeiConsigli()
     End Sub
 End Class
