@@ -468,4 +468,31 @@ Partial Public Class Form6
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Sito archeologico esplorato: la cultura del giocatore conta un reperto in più (RepertiTot),
+    ''' come nei premi in punti cultura qui sopra, e il consigliere lo annuncia in Form12.
+    ''' Archaeological site explored: the player's culture counts one more find, as in the
+    ''' culture-point awards above, and the advisor tells it in Form12.
+    ''' </summary>
+    Private Sub EsploraSito()
+        For j As Integer = 0 To 7
+            If Form3.GruppoStellare = Form3.OttoCulture(j, 0) Then
+                Form3.RepertiTot(j) += 1
+                Exit For
+            End If
+        Next
+        VediConsigliere2()
+        Form12.PictureBox2.Image = My.Resources.Cittasepolta
+        If Form3.Inglese = False Then
+            Form12.Label1.Text = "HAI ESPLORATO UN SITO ARCHEOLOGICO." & vbCrLf & vbCrLf & "HAI RICEVUTO UN PREMIO IN PUNTI CULTURA" & vbCrLf & "PROPORZIONALE AL NUMERO DEI TUOI CITTADINI," & vbCrLf & "A MERITO DEL REPERTO SCOPERTO."
+        Else
+            Form12.Label1.Text = "YOU EXPLORED AN ARCHAEOLOGICAL SITE." & vbCrLf & vbCrLf & "YOU RECEIVED AN AWARD IN CULTURE POINTS" & vbCrLf & "PROPORTIONAL TO THE NUMBER OF YOUR CITIZENS," & vbCrLf & "AS A MERIT FOR THE DISCOVERED FIND."
+        End If
+        Form12.ShowDialog()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
 End Class
