@@ -22,8 +22,14 @@ Partial Class Form3
 
     ''' <summary>Nome del tipo d'astronave 1..15. / Name of ship type 1..15.</summary>
     Private Function NomeAstronave(Tipo As Integer) As String
-        Dim Lettere() As String = {"J/R", "D/S", "A/Q", "P", "K/T", "F", "O", "M"}
-        If Tipo >= 8 Then Return "BASE TERRAFORMING " + Lettere(Tipo - 8)
+        ' Basi terraforming 8..15 per le lettere dei pianeti di Form6.2. / Bases by planet letter.
+        If Tipo >= 8 Then
+            Dim Nome As String = "TERRAFORMING:"
+            For Each Lettera In {"JR", "DS", "AQ", "P", "KT", "F", "O", "M"}(Tipo - 8)
+                Nome += " " + If(Inglese, NomiPianetiEn, NomiPianetiIt)(LetterePianeti.IndexOf(Lettera))
+            Next
+            Return Nome
+        End If
         If Inglese = False Then
             Return {"SONDA SEMPLICE", "SONDA INTELLIGENTE", "ASTRONAVE MULTIUSO", "ASTRONAVE DIPLOMATICA",
                     "PICCOLA COLONIA INTERPLANETARIA", "PICCOLA COLONIA INTERSTELLARE", "GRANDE COLONIA INTERSTELLARE"}(Tipo - 1)
@@ -61,30 +67,29 @@ Partial Class Form3
             ComboBox1.Items.Add(NomeAstronave(Tipo))
         Next
         ComboBox1.SelectedIndex = 0
+        ComboBox1.DropDownWidth = 420
         ListBox1.HorizontalScrollbar = True
     End Sub
 
     ''' <summary>
-    ''' Una riga per astronave: tipo, stato, stelle, anno d'arrivo; la scelta resta.
-    ''' One row per ship: type, state, stars, arrival year; the choice is kept.
+    ''' Da DisegnaMappa: il cerchio arancione del rischio (Form7, nodo 35) dove una nave aspetta la
+    ''' missione, poi l'elenco: una riga per nave con tipo, stato, stelle e anno d'arrivo.
+    ''' From DisegnaMappa: the orange risk ring where a ship waits for its mission, then the list.
     ''' </summary>
-    Private Sub ElencoAstronavi()
+    Private Sub DisegnaAstronavi(g As Graphics)
         Dim Scelta As Integer = IxAstro
         ListBox1.Items.Clear()
         PostiElenco.Clear()
         For s = 0 To 14
+            If CercaMissioni(s) Then g.DrawEllipse(Pens.Orange, ColonneGalassia(ViaggioAsG(s, 2)) * 10 - 3, RigheGalassia(ViaggioAsG(s, 2)) * 10 - 3, 16, 16)
             If ViaggioAsG(s, 0) <> 100 Then
                 PostiElenco.Add(s)
-                ListBox1.Items.Add(NomeAstronave(ViaggioAsG(s, 0)) + " - " + StatoAstronave(s) + " - " + NomeStellaAstro(ViaggioAsG(s, 1)) +
-                                   " > " + NomeStellaAstro(ViaggioAsG(s, 2)) + " - " & Math.Ceiling(DateVsG(s, 1)))
+                ListBox1.Items.Add(NomeAstronave(ViaggioAsG(s, 0)) + " - " + StatoAstronave(s) + " - " + NomeStella(ViaggioAsG(s, 1)) +
+                                   " > " + NomeStella(ViaggioAsG(s, 2)) + " - " & Math.Ceiling(DateVsG(s, 1)))
             End If
         Next
         ListBox1.SelectedIndex = PostiElenco.IndexOf(Scelta)
     End Sub
-
-    Private Function NomeStellaAstro(s As Integer) As String
-        Return {"ALPHA", "BETA", "GAMMA", "DELTA", "EPSILON"}(s Mod 5) & " " & (s \ 5)
-    End Function
 
     ''' <summary>
     ''' La nave scelta diventa IxAstro e IxViaggio; arrivata, ha le opzioni di missione in Form6.
@@ -138,13 +143,13 @@ Partial Class Form3
             DateVsG(s, 0) = 2500 + Turno
             DateVsG(s, 1) = 2500 + Turno
             IxAstro = s
-            ElencoAstronavi()
+            DisegnaMappa()
             Avviso("ASTRONAVE COSTRUITA NELLO SPAZIOPORTO.", "SPACESHIP BUILT IN THE SPACEPORT.")
         End If
     End Sub
 
     ''' <summary>
-    ''' Decide il viaggio della nave scelta, ferma in orbita o in uno spaziporto: la prima e la
+    ''' Decide il viaggio della nave scelta, ferma in orbita o in uno spazioporto: la prima e la
     ''' seconda stella e la conferma di Form4 lo scrivono. / Decides the chosen ship's voyage; Form4's
     ''' first and second star and confirm write it.
     ''' </summary>
@@ -161,7 +166,11 @@ Partial Class Form3
         FirstStar = ViaggioAsG(s, 1)
         OpzioneAstronave = False
         Cliccato = False
-        ' Lo stato 5 aspetta il nuovo spaziporto: Form4 scrive allora lo stato 6.
+        ' Prima e seconda stella si scelgono di nuovo in Form4, o Form6 offrirebbe il viaggio
+        ' interplanetario con quelle vecchie. / First and second star are chosen anew in Form4.
+        Stella1 = 100
+        Stella2 = 100
+        ' Lo stato 5 aspetta il nuovo spazioporto: Form4 scrive allora lo stato 6.
         ' State 5 waits for the new spaceport: Form4 then writes state 6.
         SpNuovoScelto = ViaggioAsG(s, 4) = 5
         If Inglese = False Then
@@ -173,8 +182,8 @@ Partial Class Form3
         End If
         Form4.Label6.Text = ""
         Form4.Label7.Text = ""
-        Avviso("VIAGGIO DECISO: CLICCA LA STELLA " + NomeStellaAstro(FirstStar) + "," + vbNewLine + "INSERISCILA COME PRIMA STELLA, POI SCEGLI LA SECONDA.",
-               "VOYAGE DECIDED: CLICK THE STAR " + NomeStellaAstro(FirstStar) + "," + vbNewLine + "INSERT IT AS THE FIRST STAR, THEN CHOOSE THE SECOND ONE.")
+        Avviso("VIAGGIO DECISO: CLICCA LA STELLA " + NomeStella(FirstStar) + "," + vbNewLine + "INSERISCILA COME PRIMA STELLA, POI SCEGLI LA SECONDA.",
+               "VOYAGE DECIDED: CLICK THE STAR " + NomeStella(FirstStar) + "," + vbNewLine + "INSERT IT AS THE FIRST STAR, THEN CHOOSE THE SECOND ONE.")
     End Sub
 
     ''' <summary>
@@ -194,8 +203,6 @@ Partial Class Form3
                             For c = 0 To 5
                                 ViaggioAsG(s, c) = 100
                             Next
-                            DateVsG(s, 0) = 0
-                            DateVsG(s, 1) = 0
                         Else
                             CercaMissioni(s) = True
                             VisibilitaStelle(ViaggioAsG(s, 2), 0) = 2
@@ -208,7 +215,6 @@ Partial Class Form3
                 End Select
             End If
         Next
-        ElencoAstronavi()
     End Sub
 
 End Class

@@ -253,7 +253,7 @@ Public Class Form4
                 Exit Sub
             End If
         Else
-            If Button2.Text = "SAME STAR CONFIRMED" Or Button2.Text = "SPACESHIP READY" Or Button2.Text = "SPACESHIP ON VOYAGE" Or Button2.Text = "ONLY INTERPLANETARY TRIPS" Then
+            If Button2.Text = "SAME STAR CONFIRMED" Or Button2.Text = "SPACESHIP READY" Or Button2.Text = "SPACESHIP ON THE MOVE" Or Button2.Text = "ONLY INTERPLANETARY TRIPS" Then
                 Exit Sub
             End If
         End If
@@ -1131,9 +1131,11 @@ Public Class Form4
 
         End If
 
-        ' Every path ends here. The caption goes back to "OK" and the dialog closes, so a puzzle,
+        ' Every path ends here. The caption goes back to "OK", a pending confirm is dropped (or the
+        ' next first click would confirm with the old stars) and the dialog closes, so a puzzle,
         ' exchange or mission message never keeps it open.
         Button1.Text = "OK"
+        Form3.ViaggioOk = False
         Me.Close()
 
     End Sub

@@ -105,11 +105,11 @@ Partial Public Class Form6
         End If
         '<%%%%%%%%%>
         If Form3.Inglese = False Then
-            ' This must match the exact text Form4 puts in Label5 in each language; if that
+            ' This must match the text Form4 puts in Label5 (less its leading spaces); if that
             ' wording changes, Button4 is no longer hidden here.
-            If Form4.Label5.Text = "PER DISTANZE INTERSTELLARI" Then Button4.Visible = False
+            If Form4.Label5.Text.Trim = "PER DISTANZE INTERSTELLARI" Then Button4.Visible = False
         Else
-            If Form4.Label5.Text = "FOR INTERSTELLAR DISTANCES" Then Button4.Visible = False
+            If Form4.Label5.Text.Trim = "FOR INTERSTELLAR DISTANCES" Then Button4.Visible = False
         End If
         '<%%%%%%%%%%%>
         If Form3.OpzioneAstronave = False And Form3.ViaggioDeciso = True Then
