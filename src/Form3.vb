@@ -157,6 +157,7 @@ Public Class Form3
         Else
             NuovaGalassia()
         End If
+        ScegliStella(Stella)
         DisegnaMappa()
     End Sub
 
@@ -206,7 +207,7 @@ Public Class Form3
             SubSettoreG(s) = s \ 10
             Do
                 c = 2 + (SubSettoreG(s) Mod 4) * 24 + Sorteggio.Next(0, 23)
-                r = 3 + (SubSettoreG(s) \ 4) * 33 + Sorteggio.Next(0, 31)
+                r = 3 + (SubSettoreG(s) \ 4) * 32 + Sorteggio.Next(0, 29)
                 k = 0
                 For j = 0 To s - 1
                     If Math.Abs(ColonneGalassia(j) - c) < 3 And Math.Abs(RigheGalassia(j) - r) < 3 Then k = 1
@@ -319,8 +320,8 @@ Public Class Form3
         For i = 0 To 53
             StoricoScoperte(i) = 100
             k = If(i < 15, 0, If(i < 30, 1, 2))
-            Galactopedia(i) = If(Inglese, NomiRicercaEn(i) & ": A PROGRESS OF " & Split("CULTURE,SCIENCE,TECHNOLOGY", ",")(k) & " FOR YOUR CIVILIZATION.",
-                                 NomiRicercaIt(i) & ": UN PROGRESSO " & Split("DELLA CULTURA,DELLA SCIENZA,DELLA TECNOLOGIA", ",")(k) & " PER LA TUA CIVILTA'.")
+            Galactopedia(i) = If(Inglese, NomiRicercaEn(i) & vbCrLf & "A PROGRESS OF " & Split("CULTURE,SCIENCE,TECHNOLOGY", ",")(k),
+                                 NomiRicercaIt(i) & vbCrLf & "UN PROGRESSO " & Split("DELLA CULTURA,DELLA SCIENZA,DELLA TECNOLOGIA", ",")(k))
             PercTappe(i) = 50 - 2 * (i Mod 15)
             TappeProgressi(i) = 2 + (i Mod 15) \ 4
         Next
@@ -468,11 +469,7 @@ Public Class Form3
     ''' <summary>Sceglie la stella s e apre Form4 con il suo nome e ciò che se ne sa. / Selects star s and opens Form4.</summary>
     Public Sub ApriStella(s As Integer)
         Dim cu As Integer = CulturaStella(s)
-        Stella = s
-        Label2.Text = NomeStella(s)
-        For j As Integer = 0 To 3
-            Controls("Button" & (5 + j)).Text = If(Inglese, "PLANET ", "PIANETA ") & (j + 1)
-        Next
+        ScegliStella(s)
         Form4.Label2.Text = NomiLettere(s Mod 5)
         Form4.Label3.Text = NomiGruppi(s \ 5)
         If VisibilitaStelle(s, 0) <> 2 And cu <> 0 Then
@@ -484,6 +481,15 @@ Public Class Form3
         End If
         Form4.ShowDialog()
         DisegnaMappa()
+    End Sub
+
+    ''' <summary>La stella s diventa quella scelta, con i suoi quattro pianeti. / Star s becomes the selected one.</summary>
+    Private Sub ScegliStella(s As Integer)
+        Stella = s
+        Label2.Text = NomeStella(s)
+        For j As Integer = 0 To 3
+            Controls("Button" & (5 + j)).Text = If(Inglese, "PLANET ", "PIANETA ") & (j + 1)
+        Next
     End Sub
 
     ''' <summary>
@@ -528,6 +534,9 @@ Public Class Form3
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' Legenda dei pulsanti delle strutture (Lime acceso, DarkGray spento). / Legend of the structure buttons.
+        Form9.Label7.Text = If(Inglese, "ON", "ATTIVO")
+        Form9.Label12.Text = If(Inglese, "OFF", "NON ATTIVO")
         Form9.ShowDialog()
     End Sub
 
