@@ -317,13 +317,9 @@ Public Class Form3
         PuntiCittau = 0
 
         ' Ricerca: 54 argomenti; all'inizio sono aperti i primi tre di ogni area.
+        TabelleFisse()
         For i = 0 To 53
             StoricoScoperte(i) = 100
-            k = If(i < 15, 0, If(i < 30, 1, 2))
-            Galactopedia(i) = If(Inglese, NomiRicercaEn(i) & vbCrLf & "A PROGRESS OF " & Split("CULTURE,SCIENCE,TECHNOLOGY", ",")(k),
-                                 NomiRicercaIt(i) & vbCrLf & "UN PROGRESSO " & Split("DELLA CULTURA,DELLA SCIENZA,DELLA TECNOLOGIA", ",")(k))
-            PercTappe(i) = 50 - 2 * (i Mod 15)
-            TappeProgressi(i) = 2 + (i Mod 15) \ 4
         Next
         For i = 0 To 23
             If i <= 14 Then OpzioniCultura(i) = If(i < 3, i, 100)
@@ -337,11 +333,6 @@ Public Class Form3
         For i = 0 To 3
             InvStru(i) = False
             PercInvest(i) = 0
-            ' Costo di una struttura nelle quattro risorse dei pianeti (colonne 4-7).
-            CostoStruR(i) = If(i = 0, 40, 20)
-            CostoStruF(i) = If(i = 1, 40, 20)
-            CostoStruE(i) = If(i = 2, 40, 20)
-            CostoStruA(i) = If(i = 3, 40, 20)
         Next
         StruCnt = 0
         nStruttureRicerca = 0
@@ -383,6 +374,28 @@ Public Class Form3
         Form4.Label5.Text = If(Inglese, "          FOR INTERSTELLAR DISTANCES", "          PER DISTANZE INTERSTELLARI")
         Form4.Label6.Text = ""
         Form4.Label7.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Tabelle che non cambiano e non si salvano: testi e tappe della ricerca, costi delle
+    ''' strutture. Tables that never change and are not saved.
+    ''' </summary>
+    Public Sub TabelleFisse()
+        Dim i, k As Integer
+        For i = 0 To 53
+            k = If(i < 15, 0, If(i < 30, 1, 2))
+            Galactopedia(i) = If(Inglese, NomiRicercaEn(i) & vbCrLf & "A PROGRESS OF " & Split("CULTURE,SCIENCE,TECHNOLOGY", ",")(k),
+                                 NomiRicercaIt(i) & vbCrLf & "UN PROGRESSO " & Split("DELLA CULTURA,DELLA SCIENZA,DELLA TECNOLOGIA", ",")(k))
+            PercTappe(i) = 50 - 2 * (i Mod 15)
+            TappeProgressi(i) = 2 + (i Mod 15) \ 4
+        Next
+        For i = 0 To 3
+            ' Costo di una struttura nelle quattro risorse dei pianeti (colonne 4-7).
+            CostoStruR(i) = If(i = 0, 40, 20)
+            CostoStruF(i) = If(i = 1, 40, 20)
+            CostoStruE(i) = If(i = 2, 40, 20)
+            CostoStruA(i) = If(i = 3, 40, 20)
+        Next
     End Sub
 
     ''' <summary>Una stella senza culture e senza città sepolte. / A star with no culture and no buried city.</summary>
