@@ -166,6 +166,9 @@ Partial Class Form3
         FirstStar = ViaggioAsG(s, 1)
         OpzioneAstronave = False
         Cliccato = False
+        ' Una conferma rimasta da un viaggio annullato confermerebbe subito questo.
+        ' A confirm left from a cancelled voyage would confirm this one at once.
+        ViaggioOk = False
         ' Prima e seconda stella si scelgono di nuovo in Form4, o Form6 offrirebbe il viaggio
         ' interplanetario con quelle vecchie. / First and second star are chosen anew in Form4.
         Stella1 = 100

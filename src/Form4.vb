@@ -1131,11 +1131,9 @@ Public Class Form4
 
         End If
 
-        ' Every path ends here. The caption goes back to "OK", a pending confirm is dropped (or the
-        ' next first click would confirm with the old stars) and the dialog closes, so a puzzle,
+        ' Every path ends here. The caption goes back to "OK" and the dialog closes, so a puzzle,
         ' exchange or mission message never keeps it open.
         Button1.Text = "OK"
-        Form3.ViaggioOk = False
         Me.Close()
 
     End Sub
