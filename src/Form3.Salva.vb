@@ -22,9 +22,9 @@ Partial Class Form3
         My.Settings.GiocoSalvatoX = True
         My.Settings.Save()
         If Inglese = False Then
-            Label1.Text = "GIOCO SALVATO (ANNO " & Turno & ")"
+            Label1.Text = "GIOCO SALVATO (ANNO " & (2500 + Turno) & ")"
         Else
-            Label1.Text = "GAME SAVED (YEAR " & Turno & ")"
+            Label1.Text = "GAME SAVED (YEAR " & (2500 + Turno) & ")"
         End If
     End Sub
 
@@ -54,9 +54,17 @@ Partial Class Form3
         Valore("TurnoX", Turno)
         Valore("TurnoAvanzatoX", TurnoAvanzato)
 
-        ' Mappa: una stringa per stella, i suoi quattro pianeti. / Map: one string per star, its four planets.
+        ' Mappa: una stringa per stella, i suoi quattro pianeti, poi la sua colonna, riga e lettere
+        ' dei pianeti (NuovaGalassia le sorteggia e nessun'altra impostazione le tiene).
+        ' Map: one string per star, its four planets, then its column, row and planet letters
+        ' (NuovaGalassia draws them and no other setting holds them).
         For s = 0 To 79
-            Celle("MappaDeiPianeti" & s & "X", MappaDeiPianeti, 4 * s, 4 * s + 3, 0, 17)
+            Apri("MappaDeiPianeti" & s & "X")
+            Celle("", MappaDeiPianeti, 4 * s, 4 * s + 3, 0, 17)
+            Cella(ColonneGalassia, s)
+            Cella(RigheGalassia, s)
+            Cella(TipoDeiPianeti, s)
+            Chiudi("MappaDeiPianeti" & s & "X")
         Next
         Celle("SubSettoreGVX", SubSettoreG)
         Celle("VisibilitaStelleV0X", VisibilitaStelle, , , 0, 0)
@@ -170,30 +178,49 @@ Partial Class Form3
         End If
     End Sub
 
+    ' I valori della stringa che si scrive o si legge, e quanti ne sono stati letti.
+    ' The values of the string being written or read, and how many have been read.
+    Private Parti As List(Of String)
+    Private Letti As Integer
+
+    Private Sub Apri(nome As String)
+        Parti = If(Salvataggio, New List(Of String), CStr(My.Settings(nome)).Split(";"c).ToList)
+        Letti = 0
+    End Sub
+
+    Private Sub Chiudi(nome As String)
+        If Salvataggio Then My.Settings(nome) = String.Join(";", Parti)
+    End Sub
+
+    ''' <summary>Una cella di un vettore o di una matrice. / One cell of a vector or 2-D array.</summary>
+    Private Sub Cella(m As Array, ParamArray ix() As Integer)
+        If Salvataggio Then
+            Dim v As Object = m.GetValue(ix)
+            ' "R" perche' i Single tornino identici. / "R" so Singles come back unchanged.
+            Parti.Add(If(TypeOf v Is Single, CSng(v).ToString("R"), CStr(v)))
+        Else
+            m.SetValue(Convert.ChangeType(Parti(Letti), m.GetType.GetElementType), ix)
+            Letti += 1
+        End If
+    End Sub
+
     ''' <summary>
     ''' Le celle (r0..r1, c0..c1) di una matrice, o r0..r1 di un vettore (c0 = c1 = -1), in una
-    ''' stringa con i valori separati da ";". Senza r1 si va fino all'ultima riga.
+    ''' stringa con i valori separati da ";". Senza r1 si va fino all'ultima riga; con nome = ""
+    ''' la stringa e' gia' aperta.
     ''' Cells (r0..r1, c0..c1) of a 2-D array, or r0..r1 of a vector (c0 = c1 = -1), in one string of
-    ''' values separated by ";". Without r1 it runs to the last row.
+    ''' values separated by ";". Without r1 it runs to the last row; with nome = "" the string is
+    ''' already open.
     ''' </summary>
     Private Sub Celle(nome As String, m As Array, Optional r0 As Integer = 0, Optional r1 As Integer = -1,
                       Optional c0 As Integer = -1, Optional c1 As Integer = -1)
-        Dim Valori As New List(Of String)
-        Dim Letti() As String = CStr(My.Settings(nome)).Split(";"c)
+        If nome <> "" Then Apri(nome)
         If r1 < 0 Then r1 = m.GetUpperBound(0)
         For r = r0 To r1
             For c = c0 To c1
-                Dim ix() As Integer = If(c < 0, {r}, {r, c})
-                If Salvataggio Then
-                    Dim v As Object = m.GetValue(ix)
-                    ' "R" perche' i Single tornino identici. / "R" so Singles come back unchanged.
-                    Valori.Add(If(TypeOf v Is Single, CSng(v).ToString("R"), CStr(v)))
-                Else
-                    m.SetValue(Convert.ChangeType(Letti(Valori.Count), m.GetType.GetElementType), ix)
-                    Valori.Add("")
-                End If
+                If c < 0 Then Cella(m, r) Else Cella(m, r, c)
             Next
         Next
-        If Salvataggio Then My.Settings(nome) = String.Join(";", Valori)
+        If nome <> "" Then Chiudi(nome)
     End Sub
 End Class

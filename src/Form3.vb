@@ -157,6 +157,11 @@ Public Class Form3
         Else
             NuovaGalassia()
         End If
+        ' Form4 parte dalla didascalia della prima stella. / Form4 starts at the first-star caption.
+        Form4.Button2.Text = If(Inglese, "INSERT THIS AS THE FIRST STAR", "INSERISCI QUESTA COME LA PRIMA STELLA")
+        Form4.Label5.Text = If(Inglese, "          FOR INTERSTELLAR DISTANCES", "          PER DISTANZE INTERSTELLARI")
+        Form4.Label6.Text = ""
+        Form4.Label7.Text = ""
         ScegliStella(Stella)
         DisegnaMappa()
     End Sub
@@ -369,11 +374,6 @@ Public Class Form3
         ViaggioOk = False
         Cliccato = False
         SpNuovoScelto = False
-        ' Form4 parte dalla didascalia della prima stella. / Form4 starts at the first-star caption.
-        Form4.Button2.Text = If(Inglese, "INSERT THIS AS THE FIRST STAR", "INSERISCI QUESTA COME LA PRIMA STELLA")
-        Form4.Label5.Text = If(Inglese, "          FOR INTERSTELLAR DISTANCES", "          PER DISTANZE INTERSTELLARI")
-        Form4.Label6.Text = ""
-        Form4.Label7.Text = ""
     End Sub
 
     ''' <summary>
