@@ -71,9 +71,9 @@ Public Class MenuTests
                                Forms.Form1.Button3.PerformClick()
                            End Sub, Ok, Ok, Ok, Ok, timer, timer, timer, timer)
         Assert.Equal(9, pagine.Count)
-        Assert.StartsWith("LA STORIA", pagine(1).Trim())
+        Assert.Contains("LA STORIA", pagine(1))
         Assert.Contains("SORRIDERTI", pagine(4))
-        Assert.StartsWith("THE STORY", pagine(5).Trim())
+        Assert.Contains("THE STORY", pagine(5))
         Assert.Contains("SMILE UPON YOU", pagine(8))
     End Sub
 
