@@ -468,6 +468,7 @@ Public Class Form3
     ''' <summary>Sceglie la stella s e apre Form4 con il suo nome e ciò che se ne sa. / Selects star s and opens Form4.</summary>
     Public Sub ApriStella(s As Integer)
         Dim cu As Integer = CulturaStella(s)
+        SceltaScambio(s)
         Stella = s
         Label2.Text = NomeStella(s)
         For j As Integer = 0 To 3
