@@ -93,9 +93,8 @@ Partial Class Form3
 
     ''' <summary>
     ''' Giri di costruzione dell'anno per la cultura c, ciascuno al costo perc(0..3) nelle quattro
-    ''' risorse (colonne 4-7). Ogni pianeta rende all'anno un decimo delle sue risorse per la
-    ''' popolazione sul tetto alimentare, +1% per struttura di estrazione; la parte di giro che
-    ''' avanza si gioca a sorte.
+    ''' risorse (colonne 4-7). Ogni pianeta abitato rende all'anno un decimo delle sue risorse,
+    ''' +1% per struttura di estrazione; la parte di giro che avanza si gioca a sorte.
     ''' Building rounds of the year for culture c.
     ''' </summary>
     Private Function Giri(c As Integer, perc() As Integer) As Integer
@@ -104,7 +103,7 @@ Partial Class Form3
             If perc(k) > 0 Then
                 Dim resa As Double = 0
                 For r As Integer = 0 To 319
-                    If MappaDeiPianeti(r, 1) = OttoCulture(c, 0) And MappaDeiPianeti(r, 2) > 0 Then resa += MappaDeiPianeti(r, 4 + k) * MappaDeiPianeti(r, 2) / MappaDeiPianeti(r, 3)
+                    If MappaDeiPianeti(r, 1) = OttoCulture(c, 0) And MappaDeiPianeti(r, 2) > 0 Then resa += MappaDeiPianeti(r, 4 + k)
                 Next
                 resa = resa * (100 + Strutture(c, 2)) / 1000 / perc(k)
                 If x < 0 Or resa < x Then x = resa
