@@ -482,6 +482,7 @@ Public Class Form3
     ''' <summary>Sceglie la stella s e apre Form4 con il suo nome e ciò che se ne sa. / Selects star s and opens Form4.</summary>
     Public Sub ApriStella(s As Integer)
         Dim cu As Integer = CulturaStella(s)
+        SceltaScambio(s)
         ScegliStella(s)
         Form4.Label2.Text = NomiLettere(s Mod 5)
         Form4.Label3.Text = NomiGruppi(s \ 5)
