@@ -161,6 +161,15 @@ Partial Class Form3
         Valore("CoopScambiTotX", CoopScambiTot)
         Valore("AccordiGiocX", AccordiGioc)
         Celle("AccordiTotVX", AccordiTot)
+        ' Storia di ogni cultura: quante scoperte, le strutture, le scoperte (Form3.Anno).
+        ' Each culture's history: how many discoveries, its structures, its discoveries.
+        For i = 0 To 7
+            Apri("StoricoCultureV" & i & "X")
+            Cella(RicercaCult, i)
+            Celle("", StruttureCult, i, i, 0, 3)
+            Celle("", ScoperteCult, i, i, 0, 53)
+            Chiudi("StoricoCultureV" & i & "X")
+        Next
 
         ' Fine del gioco. / End of the game.
         Valore("IxVincitoreX", IxVincitore)

@@ -6,7 +6,7 @@ Public Class SalvaTests
     Private Shared Function Stato() As String
         With Forms.Form3
             Dim v As IEnumerable(Of Object) = { .Turno, .Inglese, .Livello, .TipoVittoria, .UltimoTurno, .OriginStar, Forms.Form9.AreaTematica, .Progresso, .AvviaRicerca, .StruCnt, .Galactopedia(.Progresso)}
-            For Each a As Array In { .MappaDeiPianeti, .PopDecim, .ColonneGalassia, .RigheGalassia, .TipoDeiPianeti, .OttoCulture, .GsColore, .ViaggioAsG, .DateVsG, .OpzioniScienza, .InvStru, .StellaAS, .StellaBS, .CoopScambi}
+            For Each a As Array In { .MappaDeiPianeti, .PopDecim, .ColonneGalassia, .RigheGalassia, .TipoDeiPianeti, .OttoCulture, .GsColore, .ViaggioAsG, .DateVsG, .OpzioniScienza, .InvStru, .StellaAS, .StellaBS, .CoopScambi, .RicercaCult, .StruttureCult, .ScoperteCult}
                 v = v.Concat(a.Cast(Of Object))
             Next
             Return String.Join(" ", v)
