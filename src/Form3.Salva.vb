@@ -36,11 +36,7 @@ Partial Class Form3
         TabelleFisse()
         Salvataggio = False
         DatiSalvati()
-        ' PopDecim va di pari passo con la colonna 2 (popolazione) e StruCnt conta gli InvStru veri.
-        ' PopDecim keeps step with column 2 (population) and StruCnt counts the True InvStru.
-        For i = 0 To 319
-            PopDecim(i) = MappaDeiPianeti(i, 2)
-        Next
+        ' StruCnt conta gli InvStru veri. / StruCnt counts the True InvStru.
         StruCnt = InvStru.Count(Function(x) x)
     End Sub
 
@@ -54,13 +50,14 @@ Partial Class Form3
         Valore("TurnoX", Turno)
         Valore("TurnoAvanzatoX", TurnoAvanzato)
 
-        ' Mappa: una stringa per stella, i suoi quattro pianeti, poi la sua colonna, riga e lettere
+        ' Mappa: una stringa per stella, i suoi quattro pianeti e i loro PopDecim, poi la sua colonna, riga e lettere
         ' dei pianeti (NuovaGalassia le sorteggia e nessun'altra impostazione le tiene).
-        ' Map: one string per star, its four planets, then its column, row and planet letters
+        ' Map: one string per star, its four planets and their PopDecim, then its column, row and planet letters
         ' (NuovaGalassia draws them and no other setting holds them).
         For s = 0 To 79
             Apri("MappaDeiPianeti" & s & "X")
             Celle("", MappaDeiPianeti, 4 * s, 4 * s + 3, 0, 17)
+            Celle("", PopDecim, 4 * s, 4 * s + 3)
             Cella(ColonneGalassia, s)
             Cella(RigheGalassia, s)
             Cella(TipoDeiPianeti, s)
