@@ -157,6 +157,11 @@ Public Class Form3
         Else
             NuovaGalassia()
         End If
+        ' Form4 parte dalla didascalia della prima stella. / Form4 starts at the first-star caption.
+        Form4.Button2.Text = If(Inglese, "INSERT THIS AS THE FIRST STAR", "INSERISCI QUESTA COME LA PRIMA STELLA")
+        Form4.Label5.Text = If(Inglese, "          FOR INTERSTELLAR DISTANCES", "          PER DISTANZE INTERSTELLARI")
+        Form4.Label6.Text = ""
+        Form4.Label7.Text = ""
         ScegliStella(Stella)
         DisegnaMappa()
     End Sub
@@ -369,11 +374,6 @@ Public Class Form3
         ViaggioOk = False
         Cliccato = False
         SpNuovoScelto = False
-        ' Form4 parte dalla didascalia della prima stella. / Form4 starts at the first-star caption.
-        Form4.Button2.Text = If(Inglese, "INSERT THIS AS THE FIRST STAR", "INSERISCI QUESTA COME LA PRIMA STELLA")
-        Form4.Label5.Text = If(Inglese, "          FOR INTERSTELLAR DISTANCES", "          PER DISTANZE INTERSTELLARI")
-        Form4.Label6.Text = ""
-        Form4.Label7.Text = ""
     End Sub
 
     ''' <summary>
@@ -482,6 +482,7 @@ Public Class Form3
     ''' <summary>Sceglie la stella s e apre Form4 con il suo nome e ciò che se ne sa. / Selects star s and opens Form4.</summary>
     Public Sub ApriStella(s As Integer)
         Dim cu As Integer = CulturaStella(s)
+        SceltaScambio(s)
         ScegliStella(s)
         Form4.Label2.Text = NomiLettere(s Mod 5)
         Form4.Label3.Text = NomiGruppi(s \ 5)
