@@ -211,7 +211,9 @@ Partial Class Form3
                             VisibilitaStelle(ViaggioAsG(s, 2), 0) = 2
                         End If
                     Case 4, 6
-                        ' Di nuovo nel suo spazioporto. / In its spaceport again.
+                        ' Di nuovo nel suo spazioporto; il nuovo spazioporto scelto è usato.
+                        ' In its spaceport again; the chosen new spaceport is used up.
+                        If ViaggioAsG(s, 4) = 6 Then SpNuovoScelto = False
                         ViaggioAsG(s, 1) = ViaggioAsG(s, 2)
                         ViaggioAsG(s, 3) = ViaggioAsG(s, 2)
                         ViaggioAsG(s, 4) = 3

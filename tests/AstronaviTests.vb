@@ -182,6 +182,7 @@ Public Class AstronaviTests
                   Do
                       g.Button1.PerformClick()
                   Loop Until g.ViaggioAsG(0, 4) = 3
+                  Assert.False(g.SpNuovoScelto)
                   Assert.Equal({colonia, colonia, colonia}, {1, 2, 3}.Select(Function(c) g.ViaggioAsG(0, c)))
               End Sub, Viaggio.Concat({Nulla, Sub(d) Forms.Form6.Button4.PerformClick(), Nulla}).Concat(Viaggio.Skip(1)).ToArray())
     End Sub
