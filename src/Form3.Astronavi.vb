@@ -176,15 +176,7 @@ Partial Class Form3
         ' Lo stato 5 aspetta il nuovo spazioporto: Form4 scrive allora lo stato 6.
         ' State 5 waits for the new spaceport: Form4 then writes state 6.
         SpNuovoScelto = ViaggioAsG(s, 4) = 5
-        If Inglese = False Then
-            Form4.Button2.Text = "INSERISCI QUESTA COME LA PRIMA STELLA"
-            Form4.Label5.Text = "          PER DISTANZE INTERSTELLARI"
-        Else
-            Form4.Button2.Text = "INSERT THIS AS THE FIRST STAR"
-            Form4.Label5.Text = "          FOR INTERSTELLAR DISTANCES"
-        End If
-        Form4.Label6.Text = ""
-        Form4.Label7.Text = ""
+        PrimaStellaForm4()
         Avviso("VIAGGIO DECISO: CLICCA LA STELLA " + NomeStella(FirstStar) + "," + vbNewLine + "INSERISCILA COME PRIMA STELLA, POI SCEGLI LA SECONDA.",
                "VOYAGE DECIDED: CLICK THE STAR " + NomeStella(FirstStar) + "," + vbNewLine + "INSERT IT AS THE FIRST STAR, THEN CHOOSE THE SECOND ONE.")
     End Sub

@@ -157,13 +157,17 @@ Public Class Form3
         Else
             NuovaGalassia()
         End If
-        ' Form4 parte dalla didascalia della prima stella. / Form4 starts at the first-star caption.
+        PrimaStellaForm4()
+        ScegliStella(Stella)
+        DisegnaMappa()
+    End Sub
+
+    ''' <summary>Form4 torna alla didascalia della prima stella. / Form4 back to the first-star caption.</summary>
+    Private Sub PrimaStellaForm4()
         Form4.Button2.Text = If(Inglese, "INSERT THIS AS THE FIRST STAR", "INSERISCI QUESTA COME LA PRIMA STELLA")
         Form4.Label5.Text = If(Inglese, "          FOR INTERSTELLAR DISTANCES", "          PER DISTANZE INTERSTELLARI")
         Form4.Label6.Text = ""
         Form4.Label7.Text = ""
-        ScegliStella(Stella)
-        DisegnaMappa()
     End Sub
 
     ''' <summary>Anno successivo: le astronavi, poi le regole dell'anno. / Next year: ships, then the year's rules.</summary>
