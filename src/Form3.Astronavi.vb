@@ -63,6 +63,7 @@ Partial Class Form3
     End Sub
 
     Private Sub Astronavi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ComboBox1.Items.Clear()
         For Tipo = 1 To 15
             ComboBox1.Items.Add(NomeAstronave(Tipo))
         Next

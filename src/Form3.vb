@@ -290,6 +290,8 @@ Public Class Form3
         Stella = OriginStar
         VisibilitaStelle(OriginStar, 0) = 2
         MembroG = False
+        AccordiGioc = 0
+        ReDim RicercaCult(7), ScoperteCult(7, 53), StruttureCult(7, 3)
         For i = 0 To 4
             MembriAccordo(i) = 100
         Next

@@ -104,4 +104,28 @@ Public Class GalassiaTests
                   End With
               End Sub)
     End Sub
+
+    <Fact>
+    Sub UnSecondoGiocoRicominciaDaZeroNellaNuovaLingua()
+        Dim testi = Avvia(Sub(f)
+                              Forms.Form1.Button4.PerformClick()
+                              Forms.Form1.RadioButton3.PerformClick() 'italiano
+                              Forms.Form1.Button4.PerformClick()
+                          End Sub,
+                          Sub(g)
+                              With Forms.Form3
+                                  .RicercaCult(3) = 5 : .ScoperteCult(3, 0) = 11 : .StruttureCult(2, 1) = 4 : .AccordiGioc = 2
+                              End With
+                          End Sub,
+                          Sub(g)
+                              With Forms.Form3
+                                  Assert.Equal(15, .ComboBox1.Items.Count)
+                                  Assert.Equal("SONDA SEMPLICE", .ComboBox1.Text)
+                                  Assert.Equal(0, .RicercaCult.Sum() + .ScoperteCult.Cast(Of Integer).Sum() + .StruttureCult.Cast(Of Integer).Sum() + .AccordiGioc)
+                                  .ComboBox1.SelectedIndex = 14
+                                  .Button9.PerformClick()
+                              End With
+                          End Sub)
+        Assert.StartsWith("NON HAI ANCORA I PROGRESSI", testi(3))
+    End Sub
 End Class
