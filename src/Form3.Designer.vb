@@ -34,6 +34,7 @@ Partial Class Form3
         Button9 = New Button()
         Button10 = New Button()
         Button11 = New Button()
+        Button12 = New Button()
         ListBox1 = New ListBox()
         ComboBox1 = New ComboBox()
         CType(PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -158,6 +159,13 @@ Partial Class Form3
         Button11.Size = New Size(160, 40)
         Button11.TabIndex = 16
         ' 
+        ' Button12: trova città sepolte / find buried cities
+        ' 
+        Button12.Location = New Point(1010, 555)
+        Button12.Name = "Button12"
+        Button12.Size = New Size(330, 35)
+        Button12.TabIndex = 17
+        ' 
         ' Form3
         ' 
         AutoScaleMode = AutoScaleMode.None
@@ -180,6 +188,7 @@ Partial Class Form3
         Controls.Add(Button9)
         Controls.Add(Button10)
         Controls.Add(Button11)
+        Controls.Add(Button12)
         FormBorderStyle = FormBorderStyle.FixedSingle
         MaximizeBox = False
         Name = "Form3"
@@ -204,6 +213,7 @@ Partial Class Form3
     Friend WithEvents Button9 As Button
     Friend WithEvents Button10 As Button
     Friend WithEvents Button11 As Button
+    Friend WithEvents Button12 As Button
     Friend WithEvents ListBox1 As ListBox
     Friend WithEvents ComboBox1 As ComboBox
 End Class

@@ -142,6 +142,7 @@ Public Class Form3
             Button9.Text = "COSTRUISCI"
             Button10.Text = "VIAGGIO DELL'ASTRONAVE SCELTA"
             Button11.Text = "ESCI"
+            Button12.Text = "TROVA CITTA' SEPOLTE"
         Else
             Button1.Text = "NEXT YEAR"
             Button2.Text = "ADVISOR"
@@ -151,6 +152,7 @@ Public Class Form3
             Button9.Text = "BUILD"
             Button10.Text = "VOYAGE OF THE CHOSEN SPACESHIP"
             Button11.Text = "EXIT"
+            Button12.Text = "FIND BURIED CITIES"
         End If
         If Form1.RadioButton10.Checked Then
             CaricaGioco()
@@ -419,6 +421,11 @@ Public Class Form3
         Return NomiLettere(s Mod 5) & " " & NomiGruppi(s \ 5)
     End Function
 
+    ''' <summary>Sub-settore della stella s, come in Form4: A-1..A-4, B-1..B-4. / Sub-sector of star s.</summary>
+    Private Function SubSettore(s As Integer) As String
+        Return "AB".Substring(SubSettoreG(s) \ 4, 1) & "-" & (SubSettoreG(s) Mod 4 + 1)
+    End Function
+
     ''' <summary>Posto (0..7) della cultura del gruppo g, 100 se nessuna. / Slot of group g's culture.</summary>
     Public Function PostoCultura(g As Integer) As Integer
         For i As Integer = 0 To 7
@@ -467,7 +474,7 @@ Public Class Form3
             If MappaDeiPianeti(s, 1) = GruppoStellare Then pop += MappaDeiPianeti(s, 2)
         Next
         g.DrawString(If(Inglese, "YEAR ", "ANNO ") & (2500 + Turno), f, Brushes.White, 880, 5)
-        g.DrawString(If(Inglese, "STAR OF ORIGIN: ", "STELLA D'ORIGINE: ") & NomeStella(OriginStar) & "   " & "AB".Substring(SubSettoreG(OriginStar) \ 4, 1) & "-" & (SubSettoreG(OriginStar) Mod 4 + 1), f, Brushes.White, 5, 670)
+        g.DrawString(If(Inglese, "STAR OF ORIGIN: ", "STELLA D'ORIGINE: ") & NomeStella(OriginStar) & "   " & SubSettore(OriginStar), f, Brushes.White, 5, 670)
         g.DrawString(If(Inglese, "POPULATION: ", "POPOLAZIONE: ") & pop, f, mio, 5, 690)
         g.DrawString(If(Inglese, PopoliEn(GruppoStellare), PopoliIt(GruppoStellare)), f, mio, 5, 708)
         g.Dispose()
@@ -542,15 +549,75 @@ Public Class Form3
         DisegnaMappa()
     End Sub
 
-    ''' <summary>Il consigliere scelto in Form1. / The advisor chosen in Form1.</summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    ''' <summary>Il consigliere scelto in Form1: 0 uomo, 1 donna, 2 bambino. / The advisor chosen in Form1.</summary>
+    Private Function Consigliere() As Integer
         Dim scelta As Integer = Sorteggio.Next(0, 2)
         If Form1.RadioButton5.Checked Then scelta = 0
         If Form1.RadioButton29.Checked Then scelta = 1
         If Form1.RadioButton30.Checked Then scelta = 2
-        Form7.PictureBox1.Image = {My.Resources.CspUomoGrande2, My.Resources.CspDonnaGrande, My.Resources.CspBimboGrande}(scelta)
+        Return scelta
+    End Function
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Form7.PictureBox1.Image = {My.Resources.CspUomoGrande2, My.Resources.CspDonnaGrande, My.Resources.CspBimboGrande}(Consigliere())
         Form7.Button1.Text = If(Inglese, "CLOSE", "CHIUDI")
         Form7.ShowDialog()
+    End Sub
+
+    ''' <summary>L'enigma k è risolto, o esplorata la sua città. / Puzzle k is solved, or its city explored.</summary>
+    Private Function Risolto(k As Integer) As Boolean
+        Return DirittiEsp(k) Or Esplorata(k) Or DueCittaG
+    End Function
+
+    ''' <summary>
+    ''' TROVA CITTA' SEPOLTE: la stella scelta in Form4 (IpotesiStella) risolve l'enigma aperto
+    ''' della sua città, così Form6.2 ne permette lo scavo; dopo cinque città sepolte (solo Extra)
+    ''' si conoscono la sesta e la settima; poi gli enigmi dei satelliti giganti (DirittiEnigma) e,
+    ''' se uno è aperto, la domanda se risolverlo sulla mappa (RisolviEg).
+    ''' FIND BURIED CITIES: the star chosen in Form4 solves its city's open puzzle; after five
+    ''' cities the sixth and seventh are known; then the puzzles, and whether to solve one.
+    ''' </summary>
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        Dim testo As String = ""
+        Dim aperti As Boolean = False
+        If RisolviEg Then
+            testo = If(Inglese, "THE CHOSEN STAR IS NOT THE SOLUTION OF AN OPEN PUZZLE.", "LA STELLA SCELTA NON E' LA SOLUZIONE DI UN ENIGMA APERTO.")
+            For k As Integer = 0 To 4
+                If DirittiEnigma(k) And Not Risolto(k) And StelleCsepolte(k) = IpotesiStella Then
+                    DirittiEsp(k) = True
+                    testo = If(Inglese, "PUZZLE " & (k + 1) & " SOLVED: NOW YOU CAN EXPLORE THE BURIED CITY OF " & NomeStella(IpotesiStella) & ".",
+                                        "ENIGMA " & (k + 1) & " RISOLTO: ORA PUOI ESPLORARE LA CITTA' SEPOLTA DI " & NomeStella(IpotesiStella) & ".")
+                End If
+            Next
+            testo &= vbCrLf & vbCrLf
+            RisolviEg = False
+            IpotesiStella = 100
+        End If
+        If ContaReperti2(PostoCultura(GruppoStellare)) >= 5 And Not DueCittaG Then
+            DueCittaG = True
+            VisDueCitta = True
+            Esplorata(0) = False
+            Esplorata(1) = False
+        End If
+        testo &= If(Inglese, "THE GIANT SATELLITES' PUZZLES: THE SUB-SECTOR OF EACH BURIED CITY" & vbCrLf & "AND ITS DISTANCE FROM YOUR STAR OF ORIGIN.",
+                             "GLI ENIGMI DEI SATELLITI GIGANTI: IL SUB-SETTORE DI OGNI CITTA' SEPOLTA" & vbCrLf & "E LA SUA DISTANZA DALLA TUA STELLA D'ORIGINE.") & vbCrLf
+        For k As Integer = 0 To 4
+            If DirittiEnigma(k) Then
+                Dim s As Integer = StelleCsepolte(k)
+                Dim d As Double = CInt(Math.Sqrt((ColonneGalassia(s) - ColonneGalassia(OriginStar)) ^ 2 + (RigheGalassia(s) - RigheGalassia(OriginStar)) ^ 2) * 100) / 100
+                aperti = aperti Or Not Risolto(k)
+                testo &= vbCrLf & If(Inglese, "PUZZLE " & (k + 1) & ": SUB-SECTOR " & SubSettore(s) & ", ABOUT " & d & " LIGHT-YEARS - " & If(Risolto(k), "SOLVED", "TO BE SOLVED"),
+                                              "ENIGMA " & (k + 1) & ": SUB-SETTORE " & SubSettore(s) & ", CIRCA " & d & " ANNI-LUCE - " & If(Risolto(k), "RISOLTO", "DA RISOLVERE"))
+            End If
+        Next
+        If Not DirittiEnigma(0) Then testo &= vbCrLf & If(Inglese, "NO PUZZLE YET: EXPLORE A GIANT SATELLITE.", "ANCORA NESSUN ENIGMA: ESPLORA UN SATELLITE GIGANTE.")
+        If DueCittaG Then testo &= vbCrLf & vbCrLf & If(Inglese, "THE SIXTH AND SEVENTH BURIED CITIES: ", "LA SESTA E LA SETTIMA CITTA' SEPOLTA: ") & NomeStella(StSepolta1) & ", " & NomeStella(StSepolta2)
+        Form12.PictureBox1.Image = {My.Resources.CspUomoPiccolo2, My.Resources.CspDonnaPiccola, My.Resources.CspBimboPiccolo}(Consigliere())
+        Form12.PictureBox2.Image = My.Resources.CittasepoltaP
+        Form12.Label1.Text = testo
+        Form12.ShowDialog()
+        If aperti AndAlso MessageBox.Show(If(Inglese, "DO YOU WANT TO SOLVE A PUZZLE? CLICK ITS STAR ON THE MAP," & vbCrLf & "PRESS OK, THEN OPEN FIND BURIED CITIES AGAIN.",
+                                                      "VUOI RISOLVERE UN ENIGMA? CLICCA LA SUA STELLA SULLA MAPPA," & vbCrLf & "PREMI OK, POI RIAPRI TROVA CITTA' SEPOLTE."), Text, MessageBoxButtons.YesNo) = DialogResult.Yes Then RisolviEg = True
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

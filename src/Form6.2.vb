@@ -13,7 +13,7 @@ Partial Public Class Form6
         Dim CodT, GruppoIx, GruppoLocale, Y1, Tlp, IxLig, IxGruppoX As Integer
         Dim PPorig As String
         Dim Ok1, Ok2, Ok3, AtteggOk As Boolean
-        Dim Reperto(11) As String
+        Dim Reperto() As String = NomiReperti()
         Dim ManufattoTr As String
 
 
@@ -35,37 +35,6 @@ Partial Public Class Form6
             End If
 
             Exit Sub
-        End If
-
-        ' The order of Reperto matters. Indexes 0 to 4 are the satellite artifacts and 5 to 11 the
-        ' buried-city ones, matching the ManufattiCiv columns. Both language lists must keep the
-        ' same order.
-        If Form3.Inglese = False Then
-            Reperto(0) = "STELLA DI GIADA"
-            Reperto(1) = "PICCOLO TRANSISTOR"
-            Reperto(2) = "PRISMA DI CRISTALLO"
-            Reperto(3) = "MAPPA STELLARE"
-            Reperto(4) = "METEORITE SFERICO"
-            Reperto(5) = "BRACCIALE D'ARGENTO"
-            Reperto(6) = "MEDAGLIONE TONDO"
-            Reperto(7) = "ANELLO D'ORO"
-            Reperto(8) = "ASTROLABIO DI BRONZO"
-            Reperto(9) = "ZAFFIRO BLU"
-            Reperto(10) = "BUSSOLA ANTICA"
-            Reperto(11) = "ICONA COLORATA"
-        Else
-            Reperto(0) = "JADE STAR"
-            Reperto(1) = "SMALL TRANSISTOR"
-            Reperto(2) = "CRISTAL PRISM"
-            Reperto(3) = "STAR MAP"
-            Reperto(4) = "SPHERICAL METEORITE"
-            Reperto(5) = "SILVER BRACELET"
-            Reperto(6) = "ROUND MEDALLION"
-            Reperto(7) = "GOLDEN RING"
-            Reperto(8) = "BRONZE ASTROLABE"
-            Reperto(9) = "BLUE SAPPHIRE"
-            Reperto(10) = "ANCIENT COMPASS"
-            Reperto(11) = "COLORED ICON"
         End If
 
         PPorig = ""
@@ -1489,5 +1458,58 @@ Partial Public Class Form6
             End If
 
         End If
+    End Sub
+
+    ''' <summary>I dodici manufatti di ManufattiCiv. / The twelve artifacts of ManufattiCiv.</summary>
+    Private Function NomiReperti() As String()
+        Dim Reperto(11) As String
+        ' The order of Reperto matters. Indexes 0 to 4 are the satellite artifacts and 5 to 11 the
+        ' buried-city ones, matching the ManufattiCiv columns. Both language lists must keep the
+        ' same order.
+        If Form3.Inglese = False Then
+            Reperto(0) = "STELLA DI GIADA"
+            Reperto(1) = "PICCOLO TRANSISTOR"
+            Reperto(2) = "PRISMA DI CRISTALLO"
+            Reperto(3) = "MAPPA STELLARE"
+            Reperto(4) = "METEORITE SFERICO"
+            Reperto(5) = "BRACCIALE D'ARGENTO"
+            Reperto(6) = "MEDAGLIONE TONDO"
+            Reperto(7) = "ANELLO D'ORO"
+            Reperto(8) = "ASTROLABIO DI BRONZO"
+            Reperto(9) = "ZAFFIRO BLU"
+            Reperto(10) = "BUSSOLA ANTICA"
+            Reperto(11) = "ICONA COLORATA"
+        Else
+            Reperto(0) = "JADE STAR"
+            Reperto(1) = "SMALL TRANSISTOR"
+            Reperto(2) = "CRISTAL PRISM"
+            Reperto(3) = "STAR MAP"
+            Reperto(4) = "SPHERICAL METEORITE"
+            Reperto(5) = "SILVER BRACELET"
+            Reperto(6) = "ROUND MEDALLION"
+            Reperto(7) = "GOLDEN RING"
+            Reperto(8) = "BRONZE ASTROLABE"
+            Reperto(9) = "BLUE SAPPHIRE"
+            Reperto(10) = "ANCIENT COMPASS"
+            Reperto(11) = "COLORED ICON"
+        End If
+        Return Reperto
+    End Function
+
+    ''' <summary>GESTIONE PLANETARIA: l'inventario dei manufatti della tua cultura. / PLANETARY MANAGEMENT: your culture's artifacts.</summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim Reperto() As String = NomiReperti()
+        Dim GruppoIx As Integer = Form3.PostoCultura(Form3.GruppoStellare)
+        VediConsigliere2()
+        Form12.PictureBox2.Image = My.Resources.CittasepoltaP
+        If Form3.Inglese = False Then
+            Form12.Label1.Text = "L'INVENTARIO DEI MANUFATTI NEI PIANETI:" & vbCrLf
+        Else
+            Form12.Label1.Text = "THE INVENTORY OF ARTIFACTS ON THE PLANETS:" & vbCrLf
+        End If
+        For Y1 = 0 To 5
+            Form12.Label1.Text &= vbCrLf & Reperto(Y1) & ": " & Form3.ManufattiCiv(GruppoIx, Y1) & "        " & Reperto(Y1 + 6) & ": " & Form3.ManufattiCiv(GruppoIx, Y1 + 6)
+        Next
+        Form12.ShowDialog()
     End Sub
 End Class

@@ -5,18 +5,18 @@
 Public Class AstronaviTests
     Inherits ProvaUi
 
-    Shared ReadOnly Nulla As Action(Of Form) = Sub(d)
+    Friend Shared ReadOnly Nulla As Action(Of Form) = Sub(d)
                                                End Sub
-    Shared ReadOnly Clic As Action(Of Form) = Sub(d) Forms.Form4.Button2.PerformClick()
+    Friend Shared ReadOnly Clic As Action(Of Form) = Sub(d) Forms.Form4.Button2.PerformClick()
     ' Finestre di Parti: costruita, viaggio deciso, Form4 prima stella, Form4 seconda stella e
     ' conferma (tempo di viaggio, partita). / Windows of Parti.
-    Shared ReadOnly Viaggio() As Action(Of Form) = {Nulla, Nulla, Clic, Sub(d)
+    Friend Shared ReadOnly Viaggio() As Action(Of Form) = {Nulla, Nulla, Clic, Sub(d)
                                                                                  Clic(d)
                                                                                  Clic(d)
                                                                              End Sub, Nulla, Nulla}
 
     ' Form1 apre Form3 con una galassia nuova; passo gioca in Form3, le altre finestre seguono.
-    Private Function Gioca(passo As Action(Of Form3), ParamArray finestre() As Action(Of Form)) As List(Of String)
+    Friend Shared Function Gioca(passo As Action(Of Form3), ParamArray finestre() As Action(Of Form)) As List(Of String)
         Return Avvia(New Action(Of Form)() {Sub(f) Forms.Form1.Button4.PerformClick(), Sub(f) passo(Forms.Form3)}.Concat(finestre).ToArray())
     End Function
 
@@ -44,13 +44,13 @@ Public Class AstronaviTests
         g.ApriStella(dest)
     End Sub
 
-    Private Shared Sub Parti(g As Form3, tipo As Integer, dest As Integer, ParamArray scoperte() As Integer)
+    Friend Shared Sub Parti(g As Form3, tipo As Integer, dest As Integer, ParamArray scoperte() As Integer)
         Costruisci(g, tipo, scoperte)
         Manda(g, dest)
     End Sub
 
     ' Anni finché la nave scelta arriva, poi Form4 della stella d'arrivo. / Years until it arrives.
-    Private Shared Sub Arriva(g As Form3)
+    Friend Shared Sub Arriva(g As Form3)
         Do
             g.Button1.PerformClick()
         Loop Until g.CercaMissioni(g.IxAstro) OrElse g.Turno > 300
@@ -61,7 +61,7 @@ Public Class AstronaviTests
         Return DirectCast(g.PictureBox1.Image, Drawing.Bitmap).GetPixel(g.ColonneGalassia(s) * 10 + 5, g.RigheGalassia(s) * 10 + 5)
     End Function
 
-    Shared ReadOnly Tutto() As Integer = {37, 38, 29, 49, 50, 51, 52, 53}
+    Friend Shared ReadOnly Tutto() As Integer = {37, 38, 29, 49, 50, 51, 52, 53}
 
     <Fact>
     Sub UnaSondaParteArrivaECompieLaMissione()
