@@ -326,8 +326,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Game length and victory type are bound in pairs: 750 years with Cultura, 1000 with Armonia,
-    ''' 1250 with Pura. Each side checks the other. The chain ends because setting Checked to a
-    ''' value it already has raises no CheckedChanged.
+    ''' 1250 with Pura, or with Extra, which 1250 leaves checked. Each side checks the other. The
+    ''' chain ends because setting Checked to a value it already has raises no CheckedChanged.
     ''' </summary>
     Private Sub RadioButton24_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton24.CheckedChanged
         If RadioButton24.Checked Then
@@ -346,7 +346,7 @@ Public Class Form1
     Private Sub RadioButton26_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton26.CheckedChanged
         If RadioButton26.Checked = True Then
             Form3.UltimoTurno = 1250
-            RadioButton21.Checked = True
+            If Not RadioButton28.Checked Then RadioButton21.Checked = True
         End If
 
     End Sub

@@ -120,7 +120,7 @@ Partial Public Class Form6
                     GraficoRiciclo.DrawEllipse(Pens.Black, XX, YY, Latox - 1, Latoy - 1)
                 End If
 
-            ElseIf Form3.ViaggioAsG(Form3.IxAstro, 4) = 3 And Form3.ViaggioAsG(Form3.IxViaggio, 1) =
+            ElseIf Form3.ViaggioAsG(Form3.IxViaggio, 4) = 3 And Form3.ViaggioAsG(Form3.IxViaggio, 1) =
                    Form3.MappaDeiPianeti(Form3.IxPianeta, 0) Or Form3.ViaggioAsG(Form3.IxViaggio, 2) =
                    Form3.MappaDeiPianeti(Form3.IxPianeta, 0) Then
                 ' Same steps as the branch above, but for the ship at IxViaggio, entered when its
@@ -182,7 +182,7 @@ Partial Public Class Form6
                 Form3.DateVsG(Form3.IxViaggio, 1) = 0
                 Form3.Cliccato = False
 
-                Form3.CercaMissioni(Form3.IxAstro) = False
+                Form3.CercaMissioni(Form3.IxViaggio) = False
 
                 ' Set before drawing, as in the branch above.
                 Smantellata = True
@@ -229,5 +229,6 @@ Partial Public Class Form6
                 MessageBox.Show("IT'S POSSIBLE TO DISMANTLE A SPACESHIP ONLY ONCE.")
             End If
         End If
+        GraficoRiciclo.Dispose()
     End Sub
 End Class

@@ -47,6 +47,8 @@ Public Class MenuTests
                       Assert.Equal("28 26 2 1 1250", scelte())
                       .RadioButton23.PerformClick() 'Cultura
                       Assert.Equal("23 24 1 4 750", scelte())
+                      .RadioButton28.PerformClick() 'Extra da 750 anni / Extra from 750 years
+                      Assert.Equal("28 26 2 1 1250", scelte())
                       .RadioButton25.PerformClick() '1000 anni
                       .RadioButton2.PerformClick() '12 reperti: restano 8 / 12 finds: 8 stay
                       Assert.Equal("22 25 1 3 1000", scelte())
