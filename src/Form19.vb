@@ -29,9 +29,9 @@ Public Class Form19
         ' the man portrait is shown.
         If Form1.RadioButton4.Checked = True Then
             Randomize()
-            ' The upper bound of Next is exclusive, so the random pick is only 0 or 1 (man or
-            ' woman), never 2.
-            Scelta = Form3.Sorteggio.Next(0, 2)
+            ' The upper bound of Next is exclusive, so the random pick is 0, 1 or 2 (man, woman
+            ' or child).
+            Scelta = Form3.Sorteggio.Next(0, 3)
         End If
         If Form1.RadioButton5.Checked = True Then
             Scelta = 0

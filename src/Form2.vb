@@ -22,4 +22,10 @@ Public Class Form2
         End If
         Button1.Text = "OK"
     End Sub
+
+    ' OK, la X o il Tick: il conto dei 20 s riparte alla pagina dopo. / OK, the X or the tick: the
+    ' 20 s count starts afresh at the next page.
+    Private Sub Form2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Form1.Timer1.Stop()
+    End Sub
 End Class

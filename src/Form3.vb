@@ -551,7 +551,7 @@ Public Class Form3
 
     ''' <summary>Il consigliere scelto in Form1: 0 uomo, 1 donna, 2 bambino. / The advisor chosen in Form1.</summary>
     Private Function Consigliere() As Integer
-        Dim scelta As Integer = Sorteggio.Next(0, 2)
+        Dim scelta As Integer = Sorteggio.Next(0, 3)
         If Form1.RadioButton5.Checked Then scelta = 0
         If Form1.RadioButton29.Checked Then scelta = 1
         If Form1.RadioButton30.Checked Then scelta = 2

@@ -169,7 +169,7 @@ Public Class Form4
         Dim i As Integer
 
         ' Search cursor: each click resumes from the row after the last match. It wraps to row 0
-        ' only after passing row 319, and a search that finds nothing leaves it unchanged.
+        ' after passing row 319, or after a search that finds nothing.
         If ProssimoTerraformato > 319 Then
             ProssimoTerraformato = 0
         End If
@@ -201,6 +201,7 @@ Public Class Form4
             End If
 
         Next
+        If i > 319 Then ProssimoTerraformato = 0
 
     End Sub
 
@@ -1012,6 +1013,7 @@ Public Class Form4
         Else
             traccia.DrawEllipse(Pens.Gold, X, Y, W, H)
         End If
+        traccia.Dispose()
 
     End Sub
 

@@ -108,6 +108,7 @@ Partial Public Class Form6
             End If
             ' Returns before Close(), so after an orbit the dialog stays open; only the refusal
             ' path below closes it.
+            m.Dispose()
             Exit Sub
         Else
             If Form3.Inglese = False Then
@@ -117,7 +118,7 @@ Partial Public Class Form6
             End If
         End If
 
-
+        m.Dispose()
         Close()
     End Sub
 
@@ -187,6 +188,7 @@ Partial Public Class Form6
 
             Form4.Button1.Text = "OK"
 
+            m.Dispose()
             Close()
         End If
     End Sub

@@ -171,6 +171,7 @@ Partial Public Class Form6
             GraphicsO.DrawEllipse(Pens.Black, Xo, Yo, OvalWidth - 1, OvalHeight - 1)
 
         End If
+        GraphicsO.Dispose()
 
         Me.Close()
 

@@ -458,8 +458,8 @@ Partial Public Class Form6
         Dim RandomSesso As Integer
         If Form1.RadioButton4.Checked = True Then
             Randomize()
-            ' Next(0, 2) returns only 0 or 1, so the random choice never picks the child picture.
-            RandomSesso = Form3.Sorteggio.Next(0, 2)
+            ' Next(0, 3) returns 0, 1 or 2, so the random choice can pick the child picture too.
+            RandomSesso = Form3.Sorteggio.Next(0, 3)
         End If
         ' These checks run after the random draw, so a checked fixed option replaces it. With no
         ' option checked, RandomSesso stays 0 and the man picture is used.

@@ -1754,7 +1754,7 @@ Public Class Form9
         Dim Piloto As Integer
         If Form1.RadioButton4.Checked = True Then
             Randomize()
-            Piloto = Form3.Sorteggio.Next(0, 2)
+            Piloto = Form3.Sorteggio.Next(0, 3)
         End If
         If Form1.RadioButton5.Checked = True Then
             Piloto = 0
@@ -1818,7 +1818,7 @@ Public Class Form9
         Form12.Button1.Location = New Point(340, 615)
         If Form1.RadioButton4.Checked = True Then
             Randomize()
-            Piloto = Form3.Sorteggio.Next(0, 2)
+            Piloto = Form3.Sorteggio.Next(0, 3)
         End If
         If Form1.RadioButton5.Checked = True Then
             Piloto = 0

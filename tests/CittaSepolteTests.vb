@@ -23,7 +23,7 @@ Public Class CittaSepolteTests
 
     <Fact>
     Sub LaStellaGiustaRisolveLEnigmaELaSondaScavaLaCitta()
-        Dim citta, sbagliata As Integer, d As Double, zona As String = ""
+        Dim citta As Integer, d As Double, zona As String = ""
         Dim testi = AstronaviTests.Gioca(
             Sub(g)
                 citta = g.StelleCsepolte(0)
