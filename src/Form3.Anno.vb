@@ -123,8 +123,8 @@ Partial Class Form3
                 PopDecim(r) += 0.04F * PopDecim(r) * (1 - PopDecim(r) / MappaDeiPianeti(r, 3))
                 MappaDeiPianeti(r, 2) = CInt(Math.Floor(PopDecim(r)))
             ElseIf MappaDeiPianeti(r, 16) = 3 And MappaDeiPianeti(r, 17) = Turno And MappaDeiPianeti(r, 1) = GruppoStellare Then
-                MessageBox.Show(If(Inglese, "TERRAFORMING COMPLETED ON PLANET " & (r Mod 4 + 1) & " OF " & NomeStella(r \ 4) & ":" & vbNewLine & "NOW IT CAN BE COLONIZED.",
-                                            "TERRAFORMAZIONE COMPLETATA SUL PIANETA " & (r Mod 4 + 1) & " DI " & NomeStella(r \ 4) & ":" & vbNewLine & "ORA SI PUO' COLONIZZARE."))
+                Avviso("TERRAFORMAZIONE COMPLETATA SUL PIANETA " & (r Mod 4 + 1) & " DI " & NomeStella(r \ 4) & ":" & vbNewLine & "ORA SI PUO' COLONIZZARE.",
+                       "TERRAFORMING COMPLETED ON PLANET " & (r Mod 4 + 1) & " OF " & NomeStella(r \ 4) & ":" & vbNewLine & "NOW IT CAN BE COLONIZED.")
             End If
         Next
     End Sub
@@ -145,13 +145,13 @@ Partial Class Form3
                 CoopScambi(IndiceScambio) = 0
                 AttivaScambioIS = False
                 StellaASvero = False
-                MessageBox.Show(If(Inglese, "THE INTERSTELLAR CULTURAL EXCHANGE" & vbNewLine & "WITH " & NomeStella(s) & " HAS BEGUN.",
-                                            "LO SCAMBIO CULTURALE INTERSTELLARE" & vbNewLine & "CON " & NomeStella(s) & " E' INIZIATO."))
+                Avviso("LO SCAMBIO CULTURALE INTERSTELLARE" & vbNewLine & "CON " & NomeStella(s) & " E' INIZIATO.",
+                       "THE INTERSTELLAR CULTURAL EXCHANGE" & vbNewLine & "WITH " & NomeStella(s) & " HAS BEGUN.")
                 Exit Sub
             End If
         Next
-        MessageBox.Show(If(Inglese, "...UNFORTUNATELY YOU CAN'T CHOOSE THIS STAR" & vbNewLine & "AS THE SECOND STAR OF THE EXCHANGE, BECAUSE" & vbNewLine & "THERE ARE NO PLANETS OF ANOTHER CULTURE.",
-                                    "...PURTROPPO NON PUOI SCEGLIERE QUESTA STELLA" & vbNewLine & "COME SECONDA STELLA DELLO SCAMBIO, PERCHE'" & vbNewLine & "NON CI SONO PIANETI DI UN'ALTRA CULTURA."))
+        Avviso("...PURTROPPO NON PUOI SCEGLIERE QUESTA STELLA" & vbNewLine & "COME SECONDA STELLA DELLO SCAMBIO, PERCHE'" & vbNewLine & "NON CI SONO PIANETI DI UN'ALTRA CULTURA.",
+               "...UNFORTUNATELY YOU CAN'T CHOOSE THIS STAR" & vbNewLine & "AS THE SECOND STAR OF THE EXCHANGE, BECAUSE" & vbNewLine & "THERE ARE NO PLANETS OF ANOTHER CULTURE.")
     End Sub
 
     ''' <summary>
@@ -201,8 +201,8 @@ Partial Class Form3
         If p = 1 Then OpzionePremio1 += 1
         If p = 2 Then OpzionePremio2 += 1
         If p = 3 Then OpzionePremio3 += 1
-        MessageBox.Show(If(Inglese, "HISTORICAL GALACTIC AWARDING FOR YOUR CULTURAL EXCHANGES:" & vbNewLine & Split("FREE ARCHAEOLOGICAL DIGGING PERMIT,DOUBLE ARCHAEOLOGICAL DIG,TERRAFORMING OF A GAS GIANT INTO FAVOLOSIA", ",")(p - 1),
-                                    "PREMIAZIONE GALATTICA STORICA PER I TUOI SCAMBI CULTURALI:" & vbNewLine & Split("PERMESSO DI LIBERO SCAVO ARCHEOLOGICO,DOPPIO SCAVO ARCHEOLOGICO,TERRAFORMAZIONE DI UN GIGANTE GASSOSO IN FAVOLOSIA", ",")(p - 1)))
+        Avviso("PREMIAZIONE GALATTICA STORICA PER I TUOI SCAMBI CULTURALI:" & vbNewLine & Split("PERMESSO DI LIBERO SCAVO ARCHEOLOGICO,DOPPIO SCAVO ARCHEOLOGICO,TERRAFORMAZIONE DI UN GIGANTE GASSOSO IN FAVOLOSIA", ",")(p - 1),
+               "HISTORICAL GALACTIC AWARDING FOR YOUR CULTURAL EXCHANGES:" & vbNewLine & Split("FREE ARCHAEOLOGICAL DIGGING PERMIT,DOUBLE ARCHAEOLOGICAL DIG,TERRAFORMING OF A GAS GIANT INTO FAVOLOSIA", ",")(p - 1))
     End Sub
 
     ''' <summary>
@@ -263,8 +263,8 @@ Partial Class Form3
                         If c = 0 Then
                             MembroG = True
                             AccordiGioc += 1
-                            MessageBox.Show(If(Inglese, "YOUR CULTURE HAS SIGNED THE GALACTIC TREATY" & vbNewLine & "AND JOINED THE FEDERATION/UNIFICATION.",
-                                                        "LA TUA CULTURA HA FIRMATO IL TRATTATO GALATTICO" & vbNewLine & "ED E' ENTRATA NELLA FEDERAZIONE/UNIFICAZIONE."))
+                            Avviso("LA TUA CULTURA HA FIRMATO IL TRATTATO GALATTICO" & vbNewLine & "ED E' ENTRATA NELLA FEDERAZIONE/UNIFICAZIONE.",
+                                   "YOUR CULTURE HAS SIGNED THE GALACTIC TREATY" & vbNewLine & "AND JOINED THE FEDERATION/UNIFICATION.")
                         Else
                             AccordiTot(c) += 1
                         End If
