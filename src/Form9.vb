@@ -187,7 +187,7 @@ Public Class Form9
         Dim PM As New System.Drawing.Drawing2D.GraphicsPath()
         ' Each variable declared with As New gets its own GraphicsPath, so every ellipse sits
         ' alone in its own path.
-        Dim PMBt2, PMBt3, PMBt4, PMBt5, PMBt6, PMBt7, PMBt8 As New System.Drawing.Drawing2D.GraphicsPath()
+        Dim PMBt8, PMBt6, PMBt7, PMBt2, PMBt3, PMBt4, PMBt5 As New System.Drawing.Drawing2D.GraphicsPath()
         Dim ScambioIS As String
         Dim ScambioSI As String
         Dim i As Integer
@@ -199,28 +199,28 @@ Public Class Form9
         Button1.Region = New Region(PM)
 
         ' Button8 is 280x72, so this ellipse spans x 10..270 and y 3..67.
-        PMBt2.AddEllipse(10, 3, 260, 64)
-        Button8.Region = New Region(PMBt2)
+        PMBt8.AddEllipse(10, 3, 260, 64)
+        Button8.Region = New Region(PMBt8)
 
         ' Button6 and Button7 are 109x72. The ellipse spans x 7..95, leaving 14 px on the right.
-        PMBt3.AddEllipse(7, 3, 88, 64)
-        Button6.Region = New Region(PMBt3)
+        PMBt6.AddEllipse(7, 3, 88, 64)
+        Button6.Region = New Region(PMBt6)
 
-        PMBt4.AddEllipse(7, 3, 88, 64)
-        Button7.Region = New Region(PMBt4)
+        PMBt7.AddEllipse(7, 3, 88, 64)
+        Button7.Region = New Region(PMBt7)
 
         ' Buttons 2 to 5 are 331 wide and 48 to 50 high. The ellipse spans x 10..321 and y 3..44.
+        PMBt2.AddEllipse(10, 3, 311, 41)
+        Button2.Region = New Region(PMBt2)
+
+        PMBt3.AddEllipse(10, 3, 311, 41)
+        Button3.Region = New Region(PMBt3)
+
+        PMBt4.AddEllipse(10, 3, 311, 41)
+        Button4.Region = New Region(PMBt4)
+
         PMBt5.AddEllipse(10, 3, 311, 41)
-        Button2.Region = New Region(PMBt5)
-
-        PMBt6.AddEllipse(10, 3, 311, 41)
-        Button3.Region = New Region(PMBt6)
-
-        PMBt7.AddEllipse(10, 3, 311, 41)
-        Button4.Region = New Region(PMBt7)
-
-        PMBt8.AddEllipse(10, 3, 311, 41)
-        Button5.Region = New Region(PMBt8)
+        Button5.Region = New Region(PMBt5)
 
         'LINGUA
         If Form3.Inglese = False Then
