@@ -1464,16 +1464,16 @@ Public Class Form9
     ''' </summary>
     Private Sub VisualizzaScambio()
 
-        Dim NumStella, AreaStella, colore As Integer
+        Dim NumGruppo, AreaStella, colore As Integer
         Dim NomeArea As String = ""
         NomeStella = ""
-        Dim AreaCaratteri As String
-        AreaCaratteri = ""
-        ' The code is NumStella * 5 + AreaStella. For example, 37 gives NumStella 7 and AreaStella
+        Dim NomeGruppo As String
+        NomeGruppo = ""
+        ' The code is NumGruppo * 5 + AreaStella. For example, 37 gives NumGruppo 7 and AreaStella
         ' 2, so the name is "GAMMA CONO". The 16 names cover codes 0..79; a higher code leaves the
         ' second word empty.
-        NumStella = CInt(Math.Floor(CSng(StellaScambio / 5)))
-        AreaStella = StellaScambio - (NumStella * 5)
+        NumGruppo = CInt(Math.Floor(CSng(StellaScambio / 5)))
+        AreaStella = StellaScambio - (NumGruppo * 5)
         Select Case AreaStella
             Case 0
                 NomeArea = "ALPHA"
@@ -1487,41 +1487,41 @@ Public Class Form9
                 NomeArea = "EPSILON"
         End Select
 
-        Select Case NumStella
+        Select Case NumGruppo
             Case 0
-                AreaCaratteri = "CIELO AZZURRO"
+                NomeGruppo = "CIELO AZZURRO"
             Case 1
-                AreaCaratteri = "RONDINE"
+                NomeGruppo = "RONDINE"
             Case 2
-                AreaCaratteri = "LIBELLULA"
+                NomeGruppo = "LIBELLULA"
             Case 3
-                AreaCaratteri = "PETTIROSSO"
+                NomeGruppo = "PETTIROSSO"
             Case 4
-                AreaCaratteri = "FARFALLA"
+                NomeGruppo = "FARFALLA"
             Case 5
-                AreaCaratteri = "ZAFFIRO"
+                NomeGruppo = "ZAFFIRO"
             Case 6
-                AreaCaratteri = "PIRAMIDE"
+                NomeGruppo = "PIRAMIDE"
             Case 7
-                AreaCaratteri = "CONO"
+                NomeGruppo = "CONO"
             Case 8
-                AreaCaratteri = "PINGUINO"
+                NomeGruppo = "PINGUINO"
             Case 9
-                AreaCaratteri = "SALMONE"
+                NomeGruppo = "SALMONE"
             Case 10
-                AreaCaratteri = "CORALLO"
+                NomeGruppo = "CORALLO"
             Case 11
-                AreaCaratteri = "ROMBO"
+                NomeGruppo = "ROMBO"
             Case 12
-                AreaCaratteri = "SCOIATTOLO"
+                NomeGruppo = "SCOIATTOLO"
             Case 13
-                AreaCaratteri = "CASTORO"
+                NomeGruppo = "CASTORO"
             Case 14
-                AreaCaratteri = "ELEFANTE"
+                NomeGruppo = "ELEFANTE"
             Case 15
-                AreaCaratteri = "CONCHIGLIA"
+                NomeGruppo = "CONCHIGLIA"
         End Select
-        NomeStella = NomeArea + " " + AreaCaratteri
+        NomeStella = NomeArea + " " + NomeGruppo
         ' The color comes from StellaCult of the row, not from the star itself, so both calls for
         ' one row set the same color. Column 1 of GsColore holds the color code: 0..7 are mapped
         ' below, and any other value falls through to white.
