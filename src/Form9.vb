@@ -1745,27 +1745,27 @@ Public Class Form9
     End Sub
 
     ''' <summary>
-    ''' Development help in Form12 with a pilot picture chosen by the Form1 radios: RadioButton4
+    ''' Development help in Form12 with an adviser picture chosen by the Form1 radios: RadioButton4
     ''' draws at random, while 5, 29 and 30 give 0, 1 and 2. Later checks override earlier ones, and
-    ''' if none is checked Piloto stays 0.
+    ''' if none is checked Consigliere stays 0.
     ''' </summary>
     Private Sub Label22_Click(sender As Object, e As EventArgs) Handles Label22.Click
         'Istruzioni snello
-        Dim Piloto As Integer
+        Dim Consigliere As Integer
         If Form1.RadioButton4.Checked = True Then
             Randomize()
-            Piloto = Form3.Sorteggio.Next(0, 3)
+            Consigliere = Form3.Sorteggio.Next(0, 3)
         End If
         If Form1.RadioButton5.Checked = True Then
-            Piloto = 0
+            Consigliere = 0
         End If
         If Form1.RadioButton29.Checked = True Then
-            Piloto = 1
+            Consigliere = 1
         End If
         If Form1.RadioButton30.Checked = True Then
-            Piloto = 2
+            Consigliere = 2
         End If
-        Select Case Piloto
+        Select Case Consigliere
             Case 0
                 Form12.PictureBox1.Image = My.Resources.CspUomoPiccolo2
             Case 1
@@ -1807,7 +1807,7 @@ Public Class Form9
 
     Private Sub Label19_Click(sender As Object, e As EventArgs) Handles Label19.Click
         'Istruzioni completo sugli scambi culturali
-        Dim Piloto As Integer
+        Dim Consigliere As Integer
 
         ' Exchange row clicks set this back to False.
         Form3.RichiestaInfoSC = True
@@ -1818,18 +1818,18 @@ Public Class Form9
         Form12.Button1.Location = New Point(340, 615)
         If Form1.RadioButton4.Checked = True Then
             Randomize()
-            Piloto = Form3.Sorteggio.Next(0, 3)
+            Consigliere = Form3.Sorteggio.Next(0, 3)
         End If
         If Form1.RadioButton5.Checked = True Then
-            Piloto = 0
+            Consigliere = 0
         End If
         If Form1.RadioButton29.Checked = True Then
-            Piloto = 1
+            Consigliere = 1
         End If
         If Form1.RadioButton30.Checked = True Then
-            Piloto = 2
+            Consigliere = 2
         End If
-        Select Case Piloto
+        Select Case Consigliere
             Case 0
                 Form12.PictureBox1.Image = My.Resources.CspUomoPiccolo2
             Case 1
