@@ -2,7 +2,7 @@ Imports System.Drawing.Drawing2D
 
 ''' <summary>
 ''' Advisor window that walks a fixed question tree. Each node is a number rendered by
-''' AlberoDeiConsigli, and the four click handlers on Label3 to Label7 hold the edges. Label2 shows
+''' AlberoDeiConsigli, and the five click handlers on Label3 to Label7 hold the edges. Label2 shows
 ''' the answer and Label3 to Label7 are the selectable lines. The tree starts at node 0 on load.
 ''' </summary>
 Public Class Form7
@@ -168,7 +168,7 @@ Public Class Form7
         AlberoDeiConsigli()
     End Sub
     ''' <summary>
-    ''' Draws node Nodo into Label2 to Label7 and makes it current. Keep this method and the four
+    ''' Draws node Nodo into Label2 to Label7 and makes it current. Keep this method and the five
     ''' handlers in agreement. Every label a node leaves visible needs a Case for that node in its
     ''' handler, or the click drops to the root. Every node a handler can produce needs a Case here,
     ''' or the root text is shown instead.
