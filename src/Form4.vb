@@ -511,7 +511,7 @@ Public Class Form4
                 'Se l'astronave ha un atterraggio forzato e non ha l'autopilota
                 If Form3.OpzioneAstronave = False Then
 
-                    ChiamaStella2()
+                    ChiamaFirstStar()
 
                     If Form3.Inglese = False Then 'ITALIANO
                         MessageBox.Show("DEVI SCEGLIERE LA STELLA: " + TipoStella + " " + GruppoSt + "," + vbNewLine + "IN CUI L'ASTRONAVE E' STATA PRODOTTA O IN SCALO!")
@@ -633,7 +633,7 @@ Public Class Form4
     ''' <summary>
     ''' Same lookup as ChiamaStella, applied to FirstStar.
     ''' </summary>
-    Private Sub ChiamaStella2()
+    Private Sub ChiamaFirstStar()
 
         Dim GruppoS As Integer
         GruppoS = CInt(Math.Floor(Form3.FirstStar / 5))
@@ -716,7 +716,7 @@ Public Class Form4
     ''' <summary>
     ''' Same lookup as ChiamaStella, applied to FirstStar2.
     ''' </summary>
-    Private Sub ChiamaStella3()
+    Private Sub ChiamaFirstStar2()
 
         Dim GruppoS As Integer
         GruppoS = CInt(Math.Floor(Form3.FirstStar2 / 5))
@@ -1068,7 +1068,7 @@ Public Class Form4
             If Button1.Text = "CERCA MISSIONI" Then
                 ' This is only a warning. The dialog still closes below, whichever star is chosen.
                 If Form3.CercaMissioni(Form3.IxAstro) = True And Not Form3.Stella = Form3.FirstStar2 Then
-                    ChiamaStella3()
+                    ChiamaFirstStar2()
                     MessageBox.Show("DEVI SCEGLIERE LA STELLA: " + TipoStella + " " + GruppoSt + "," + vbNewLine + "IN CUI L'ASTRONAVE COMPIE LA SUA MISSIONE!")
                 End If
             End If
@@ -1077,7 +1077,7 @@ Public Class Form4
 
             If Button1.Text = "SEARCH FOR MISSIONS" Then
                 If Form3.CercaMissioni(Form3.IxAstro) = True And Not Form3.Stella = Form3.FirstStar2 Then
-                    ChiamaStella3()
+                    ChiamaFirstStar2()
                     MessageBox.Show("YOU SHOULD CHOOSE THE STAR: " + TipoStella + " " + GruppoSt + "," + vbNewLine + "WHERE THE SPACESHIP ACCOMPLISH THE MISSION!")
                 End If
             End If
