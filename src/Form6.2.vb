@@ -90,7 +90,7 @@ Partial Public Class Form6
 
                         ' And binds tighter than Or. The test reads as: (unowned, marked 100, and
                         ' column 5 is not 5000) or (empty and already owned by the player). After
-                        ' the check at 94, the second part only lets through planets whose
+                        ' the Turno check above, the second part only lets through planets whose
                         ' terraforming by the player has finished.
                         If Form3.MappaDeiPianeti(Form3.IxPianeta, 1) = 100 And Not Form3.MappaDeiPianeti(Form3.IxPianeta, 5) = 5000 Or Form3.MappaDeiPianeti(Form3.IxPianeta, 2) = 0 And Form3.MappaDeiPianeti(Form3.IxPianeta, 1) = Form3.GruppoStellare Then
 
@@ -301,7 +301,7 @@ Partial Public Class Form6
                                 Form3.TipoDeiPianeti(Form3.MappaDeiPianeti(Form3.IxPianeta, 0)) = Form3.TipoDeiPianeti(Form3.MappaDeiPianeti(Form3.IxPianeta, 0)).Insert(CodT, "W")
                                 Form3.MappaDeiPianeti(Form3.IxPianeta, 1) = Form3.GruppoStellare
                                 ' Column 16 = 3 marks the planet as terraformed or in progress.
-                                ' The check at 292 rejects it from then on, so terraforming
+                                ' The check above rejects it from then on, so terraforming
                                 ' happens once per planet.
                                 Form3.MappaDeiPianeti(Form3.IxPianeta, 16) = 3
                                 Form3.MappaDeiPianeti(Form3.IxPianeta, 3) = 1500
@@ -324,7 +324,7 @@ Partial Public Class Form6
                                 Form3.CercaMissioni(Form3.IxAstro) = False
                                 ' Terraforming ends 21 turns from now; for example, started at
                                 ' turn 10, it ends at 31. Until Turno reaches this value, the
-                                ' checks at 94 and 175 refuse colonisation.
+                                ' checks in Cases 1 and 2 refuse colonisation.
                                 Form3.MappaDeiPianeti(Form3.IxPianeta, 17) = Form3.Turno + 21
 
                                 VediConsigliere2()
@@ -797,7 +797,7 @@ Partial Public Class Form6
 
                     ' The cap is 4 satellites for victory types above 1 and 5 for type 1; other
                     ' types have no cap. The tests use equality, which works as a cap only while
-                    ' ContaReperti1 rises one step at a time, as at 872.
+                    ' ContaReperti1 rises one step at a time, as below.
                     If Form3.ContaReperti1(GruppoIx) = 4 And Form3.TipoVittoria > 1 Then
                         If Form3.Inglese = False Then
                             MessageBox.Show("IL CONSIGLIERE AVVISA:" & vbCrLf &
@@ -935,7 +935,7 @@ Partial Public Class Form6
                     VediConsigliere2()
                     Form12.PictureBox2.Image = My.Resources.SatelliteGp
                     If Form3.Inglese = False Then
-                        ' Reperto(Y1) must be read before the loop at 905, which reuses Y1.
+                        ' Reperto(Y1) must be read before the DirittiEnigma loop, which reuses Y1.
                         Form12.Label1.Text = "Il Satellite Gigante è stato esplorato e gli astronauti" & vbCrLf &
                                         "hanno tovato il manufatto: " & Reperto(Y1) & vbCrLf &
                                         "guarda: L'INVENTARIO dei manufatti nei pianeti" & vbCrLf &
@@ -967,7 +967,7 @@ Partial Public Class Form6
 
                     ' Buried-city caps: 4 unless the victory type is 1, 5 unless DueCittaG is set,
                     ' and never more than 7. The first two use equality and rely on ContaReperti2
-                    ' rising by one at 1202.
+                    ' rising by one per dig, below.
                     If Form3.ContaReperti2(GruppoIx) = 4 And Form3.TipoVittoria <> 1 Then
                         VediConsigliere2()
                         Form12.PictureBox2.Image = My.Resources.LeggiGalassia
@@ -1225,7 +1225,7 @@ Partial Public Class Form6
 
                     ' From here on, Ok1 no longer means a permission. It records whether the bonus
                     ' card chose a missing artifact, and it picks which result dialog is shown at
-                    ' 1228.
+                    ' the end.
                     Ok1 = False
 
                     For Y1 = 0 To 7
@@ -1299,7 +1299,7 @@ Partial Public Class Form6
 
                     If Form3.DueCittaG = False Then
                         For Y4 = 0 To 4
-                            ' Revoking DirittiEsp after marking Esplorata means the check at 986
+                            ' Revoking DirittiEsp after marking Esplorata means the DirittiEsp check
                             ' fails for this star next time. Each solved puzzle therefore allows
                             ' one dig.
                             If Form3.StelleCsepolte(Y4) = Form3.Stella And Form3.DirittiEsp(Y4) = True Then Form3.Esplorata(Y4) = True : Form3.DirittiEsp(Y4) = False : Exit For
@@ -1413,7 +1413,7 @@ Partial Public Class Form6
 
             Form3.OpzioneCambioSp(Form3.IxAstro) = False
             ' 100 in every ViaggioAsG column marks the ship slot as free. Column 0 is the one
-            ' tested at 1288.
+            ' tested above.
             Form3.ViaggioAsG(Form3.IxAstro, 0) = 100
             Form3.ViaggioAsG(Form3.IxAstro, 1) = 100
             Form3.ViaggioAsG(Form3.IxAstro, 2) = 100
