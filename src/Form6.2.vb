@@ -10,7 +10,7 @@ Partial Public Class Form6
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         'tasto ESPLORA
-        Dim CodT, GruppoIx, GruppoLocale, Y1, Tlp, IxLig, IxGruppoX As Integer
+        Dim CodT, GruppoIx, GruppoLocale, Y1, Tlp, IxGruppoX As Integer
         Dim PPorig As String
         Dim Ok1, Ok2, Ok3, AtteggOk As Boolean
         Dim Reperto() As String = NomiReperti()
@@ -1262,10 +1262,8 @@ Partial Public Class Form6
                         Ok3 = False
 
                         For Y1 = 5 To 11
-                            IxLig = Y1 - 5
-
                             If Form3.ManufattiCiv(GruppoIx, Y1) = 0 Then
-                                Ok3 = True : ManufattoTr &= IxLig
+                                Ok3 = True : ManufattoTr &= Y1 - 5
                             End If
                         Next
 
