@@ -455,9 +455,8 @@ Partial Public Class Form6
                     'missione AMBASCIATA
                     For Y1 = 0 To 7
                         If Form3.MappaDeiPianeti(Form3.IxPianeta, 1) = Form3.OttoCulture(Y1, 0) And Form3.MappaDeiPianeti(Form3.IxPianeta, 2) > 0 Then
-                            ' IxAmbasciata is a form field, not a local. Case 9 sends its
-                            ' delegation to this same slot without searching again, so it relies
-                            ' on an embassy having been opened first.
+                            ' IxAmbasciata is a form field, not a local. Case 9 does not
+                            ' search again: it uses the slot that Form6_Load put there.
                             IxAmbasciata = Y1
                             Exit For
                         End If
@@ -652,7 +651,7 @@ Partial Public Class Form6
                     End If
 
                     Form3.CercaMissioni(Form3.IxAstro) = False
-                    ' The target comes from the last embassy opened in Case 7. If that embassy
+                    ' The target is the slot Form6_Load put in IxAmbasciata. If that embassy
                     ' flag is False, no portrait is shown, but the ship is still used up.
                     IxGruppoX = IxAmbasciata
                     If Form3.Ambasciate(IxGruppoX) = True And Form3.GsColore(IxGruppoX, 1) = 0 Then
