@@ -6,11 +6,7 @@ Partial Public Class Form6
     Friend WithEvents Button2 As Button
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim myPen As Drawing.Pen
-        Dim myB As Drawing.SolidBrush
         Dim m As Graphics = Form3.PictureBox1.CreateGraphics()
-        Dim Vx As Integer
-        Dim Vy As Integer
         Dim Px As Integer
         Dim Py As Integer
         If Form3.OpzioneAstronave = True Then
@@ -127,10 +123,6 @@ Partial Public Class Form6
     ''' otherwise nothing happens and the dialog stays open.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim myPen As Drawing.Pen
-        Dim myB As Drawing.SolidBrush
-        Dim Vx As Integer
-        Dim Vy As Integer
         Dim Px As Integer
         Dim Py As Integer
         If Form3.ViaggioDeciso = True And Form3.OpzioneAstronave = False Then
