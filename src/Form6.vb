@@ -112,7 +112,7 @@ Partial Public Class Form6
                     Dim Ipotecusa As Integer = Form3.ColonneGalassia(Form3.StellaOr)
                     Dim Ipotecriga As Integer = Form3.RigheGalassia(Form3.StellaOr)
 
-                    Dim Ipotecol, Ipotecri, Irnd, Ipote, IxColonnaNuova, IxPianetaNuovo As Integer
+                    Dim Ipotecol, Ipotecri, Irnd, Ipote, IxPianetaNuovo, IxStellaNuova As Integer
 
                     'cerco un pianeta vuoto il più vicino
 
@@ -136,8 +136,8 @@ Partial Public Class Form6
                         If Form3.MappaDeiPianeti(Irnd, 1) = 100 And Form3.MappaDeiPianeti(Irnd, 3) >= 1000 Then
                             If DistApp < Distanza Then
                                 Distanza = DistApp
-                                IxColonnaNuova = Irnd
-                                IxPianetaNuovo = Ipote
+                                IxPianetaNuovo = Irnd
+                                IxStellaNuova = Ipote
                             End If
                         End If
                     Next
@@ -147,10 +147,10 @@ Partial Public Class Form6
                     If Distanza < 1000 Then
 
                         'disponibilità
-                        Form3.MappaDeiPianeti(IxColonnaNuova, 1) = Form3.GruppoStellare
+                        Form3.MappaDeiPianeti(IxPianetaNuovo, 1) = Form3.GruppoStellare
                         ' The new planet starts with one base and PopDecim set to 1.
-                        Form3.MappaDeiPianeti(IxColonnaNuova, 2) = 1 'base
-                        Form3.PopDecim(IxColonnaNuova) = 1
+                        Form3.MappaDeiPianeti(IxPianetaNuovo, 2) = 1 'base
+                        Form3.PopDecim(IxPianetaNuovo) = 1
 
                         ' This stays 0 if the player's group matches none of the eight cultures.
                         Dim IxCulturaIdentificata As Integer
@@ -168,14 +168,14 @@ Partial Public Class Form6
                             ' The first of seven slots holding 100 receives the new star. If all
                             ' seven are taken, the star is not added to this list.
                             If Form3.StelleAntiche(IxCulturaIdentificata, j) = 100 Then
-                                Form3.StelleAntiche(IxCulturaIdentificata, j) = Form3.MappaDeiPianeti(IxColonnaNuova, 0)
+                                Form3.StelleAntiche(IxCulturaIdentificata, j) = Form3.MappaDeiPianeti(IxPianetaNuovo, 0)
                                 Exit For
                             End If
                         Next
 
-                        ' Set this after choosing the planet, because IxPianetaNuovo is the star
+                        ' Set this after choosing the planet, because IxStellaNuova is the star
                         ' index, not the map row.
-                        Form3.VisibilitaStelle(IxPianetaNuovo, 0) = 2
+                        Form3.VisibilitaStelle(IxStellaNuova, 0) = 2
 
                         Dim NomeInv, NomePiane As String
                         NomeInv = ""
@@ -186,8 +186,8 @@ Partial Public Class Form6
                         ' and the remainder picks the Greek letter, so star 37 gives 7 rest 2,
                         ' "GAMMA CONO". Only indices 0 to 79 get a name; above that NomePiane
                         ' stays empty.
-                        NumPiaRispConsigliere = Math.Floor(CSng(Form3.MappaDeiPianeti(IxColonnaNuova, 0) / 5))
-                        resto = Form3.MappaDeiPianeti(IxColonnaNuova, 0) - (NumPiaRispConsigliere * 5)
+                        NumPiaRispConsigliere = Math.Floor(CSng(Form3.MappaDeiPianeti(IxPianetaNuovo, 0) / 5))
+                        resto = Form3.MappaDeiPianeti(IxPianetaNuovo, 0) - (NumPiaRispConsigliere * 5)
                         Select Case resto
                             Case 0
                                 NomeInv = "ALPHA"
