@@ -17,42 +17,28 @@ Partial Public Class Form6
         End If
         '<%%%%%%%%%%%%%%%%%%%%%%>
         Dim ButtonPath As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r As Region
         ' Each Region clips its button to an ellipse, so only pixels inside it are drawn and take
         ' clicks. The sizes assume the button dimensions set in the designer.
         ButtonPath.AddEllipse(5, 3, 119, 40)
-        r = New Region(ButtonPath)
-        Button1.Region = r
+        Button1.Region = New Region(ButtonPath)
         Dim ButtonPath2 As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r2 As Region
         ButtonPath2.AddEllipse(10, 3, 180, 132)
-        r2 = New Region(ButtonPath2)
-        Button2.Region = r2
+        Button2.Region = New Region(ButtonPath2)
         Dim ButtonPath3 As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r3 As Region
         ButtonPath3.AddEllipse(5, 3, 256, 74)
-        r3 = New Region(ButtonPath3)
-        Button3.Region = r3
+        Button3.Region = New Region(ButtonPath3)
         Dim ButtonPath4 As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r4 As Region
         ButtonPath4.AddEllipse(5, 3, 256, 74)
-        r4 = New Region(ButtonPath4)
-        Button4.Region = r4
+        Button4.Region = New Region(ButtonPath4)
         Dim ButtonPath5 As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r5 As Region
         ButtonPath5.AddEllipse(5, 3, 256, 74)
-        r5 = New Region(ButtonPath5)
-        Button5.Region = r5
+        Button5.Region = New Region(ButtonPath5)
         Dim ButtonPath6 As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r6 As Region
         ButtonPath6.AddEllipse(5, 3, 256, 74)
-        r6 = New Region(ButtonPath6)
-        Button6.Region = r6
+        Button6.Region = New Region(ButtonPath6)
         Dim ButtonPath7 As New System.Drawing.Drawing2D.GraphicsPath
-        Dim r7 As Region
         ButtonPath7.AddEllipse(5, 3, 256, 74)
-        r7 = New Region(ButtonPath7)
-        Button7.Region = r7
+        Button7.Region = New Region(ButtonPath7)
         '<>
         AltraCultura = ""
         Smantellata = False
