@@ -122,15 +122,6 @@ Public Class Form3
     Public GpVincitore As Integer
     Public PuntiVincitore As Integer
     Public BonusVincitore As Single
-    ' Parti scritte negli altri file di Form3. / Parts written in the other Form3 files.
-    Partial Private Sub CaricaGioco()
-    End Sub
-    Partial Private Sub SalvaGioco()
-    End Sub
-    Partial Private Sub AnnoAstronavi()
-    End Sub
-    Partial Private Sub AnnoRegole()
-    End Sub
 
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Inglese = False Then
@@ -441,9 +432,6 @@ Public Class Form3
         Next
         Return 100
     End Function
-
-    Partial Private Sub DisegnaAstronavi(g As Graphics)
-    End Sub
 
     ''' <summary>
     ''' Disegna la mappa su PictureBox1: le stelle (grigie finché non sono visibili), l'anno, in
