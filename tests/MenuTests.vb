@@ -1,4 +1,4 @@
-''' <summary>I lavori del menu iniziale, da Form1 come lo apre il programma. / The start menu's jobs.</summary>
+''' <summary>Il menu iniziale, da Form1 come lo apre il programma. / The start menu, from Form1 as the program opens it.</summary>
 Public Class MenuTests
     Inherits ProvaUi
     ' Il solo pulsante di un dialogo (OK) lo chiude. / A dialog's only button (OK) closes it.
