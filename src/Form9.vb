@@ -187,7 +187,7 @@ Public Class Form9
         Dim PM As New System.Drawing.Drawing2D.GraphicsPath()
         ' Each variable declared with As New gets its own GraphicsPath, so every ellipse sits
         ' alone in its own path.
-        Dim PMBt8, PMBt6, PMBt7, PMBt2, PMBt3, PMBt4, PMBt5 As New System.Drawing.Drawing2D.GraphicsPath()
+        Dim PMBt2, PMBt3, PMBt4, PMBt5, PMBt6, PMBt7, PMBt8 As New System.Drawing.Drawing2D.GraphicsPath()
         Dim ScambioIS As String
         Dim ScambioSI As String
         Dim i As Integer
