@@ -195,7 +195,7 @@ Partial Class Form3
         Return n
     End Function
 
-    ''' <summary>Uno dei tre premi speciali (Form6.2 li spende). / One of the three special prizes.</summary>
+    ''' <summary>Uno dei tre premi speciali (Form6.Missione li spende). / One of the three special prizes.</summary>
     Private Sub Premio()
         Dim p As Integer = Sorteggio.Next(1, 4)
         If p = 1 Then OpzionePremio1 += 1
@@ -209,7 +209,7 @@ Partial Class Form3
     ''' Le altre sette culture: costruiscono con tutte e quattro le strutture accese, studiano il
     ''' primo argomento non scoperto di un'area a caso (la probabilità di una tappa divisa per le
     ''' tappe), cambiano atteggiamento (sale con l'ambasciata) ed esplorano reperti, circa uno ogni
-    ''' 20 anni, fino ai limiti di Form6.2. The other seven cultures.
+    ''' 20 anni, fino ai limiti di Form6.Missione. The other seven cultures.
     ''' </summary>
     Private Sub AltreCulture()
         Dim c, k, t, a As Integer

@@ -22,7 +22,7 @@ Partial Class Form3
 
     ''' <summary>Nome del tipo d'astronave 1..15. / Name of ship type 1..15.</summary>
     Private Function NomeAstronave(Tipo As Integer) As String
-        ' Basi terraforming 8..15 per le lettere dei pianeti di Form6.2. / Bases by planet letter.
+        ' Basi terraforming 8..15 per le lettere dei pianeti di Form6.Missione. / Bases by planet letter.
         If Tipo >= 8 Then
             Dim Nome As String = "TERRAFORMING:"
             For Each Lettera In {"JR", "DS", "AQ", "P", "KT", "F", "O", "M"}(Tipo - 8)

@@ -186,7 +186,7 @@ Public Class Form3
     Private PopoliIt() As String = Split("AZZURRIANI,RONDINIANI,LIBELLULIANI,PETTIROSSIANI,FARFALLIANI,ZAFFIRIANI,PIRAMIDIANI,CONIANI,PINGUINIANI,SALMONIANI,CORALLIANI,ROMBIANI,SCOIATTOLIANI,CASTORIANI,ELEFANTIANI,CONCHIGLIANI", ",")
     Private PopoliEn() As String = Split("AZZURRIANS,RONDINIANS,LIBELLULIANS,PETTIROSSIANS,FARFALLIANS,ZAFFIRIANS,PIRAMIDIANS,CONIANS,PINGUINIANS,SALMONIANS,CORALLIANS,ROMBIANS,SCOIATTOLIANS,CASTORIANS,ELEFANTIANS,CONCHIGLIANS", ",")
     Private ColoriCultura() As Color = {Color.DeepSkyBlue, Color.Gold, Color.Lime, Color.DarkOrange, Color.LightCoral, Color.Blue, Color.MediumVioletRed, Color.Red}
-    ' Lettere dei pianeti (Form6.2: J/R oceano, D/S deserto, A/Q ghiaccio, P tropicale, K/T mare
+    ' Lettere dei pianeti (Form6.Missione: J/R oceano, D/S deserto, A/Q ghiaccio, P tropicale, K/T mare
     ' salato, F gigante gassoso, O petrolio, M magma, W Favolosia) più G Geolandia e H Prosperia,
     ' i pianeti abitabili in origine (Form7, nodo 29).
     Private Const LetterePianeti As String = "JRDSAQPKTFOMGHW"
@@ -559,7 +559,7 @@ Public Class Form3
 
     ''' <summary>
     ''' TROVA CITTA' SEPOLTE: la stella scelta in Form4 (IpotesiStella) risolve l'enigma aperto
-    ''' della sua città, così Form6.2 ne permette lo scavo; dopo cinque città sepolte (solo Extra)
+    ''' della sua città, così Form6.Missione ne permette lo scavo; dopo cinque città sepolte (solo Extra)
     ''' si conoscono la sesta e la settima; poi gli enigmi dei satelliti giganti (DirittiEnigma) e,
     ''' se uno è aperto, la domanda se risolverlo sulla mappa (RisolviEg).
     ''' FIND BURIED CITIES: the star chosen in Form4 solves its city's open puzzle; after five
