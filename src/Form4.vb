@@ -24,7 +24,6 @@ Public Class Form4
     Private GruppoSt As String
     Private SubSetX As String
     Private TempoAL As Single
-    Private StessaStella As Boolean
     Private AnnullaViaggio As Boolean
 
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -146,7 +145,6 @@ Public Class Form4
         AnnullaViaggio = False
         TipoStella = ""
         GruppoSt = ""
-        StessaStella = False
         Button1.Text = "OK"
 
         ' In mission mode Button2 shows the "ready" caption, which Button2_Click ignores. So no
