@@ -327,8 +327,8 @@ Partial Public Class Form6
 
                             Randomize()
                             ' 0 picks the male portrait and 1 the female one.
-                            Dim Avrank As Integer = Form3.Sorteggio.Next(0, 2) 'estraggo testimonial maschio o femmina
-                            If Avrank = 0 Then
+                            Dim Sesso As Integer = Form3.Sorteggio.Next(0, 2) 'estraggo testimonial maschio o femmina
+                            If Sesso = 0 Then
                                 If Form3.Inglese = False Then
                                     Form15.Label7.Text = "AMBASCIATORE" & vbCrLf & "DEGLI AZZURRIANI" & vbCrLf & "AMBASCIATA APERTA"
                                 Else
