@@ -68,7 +68,7 @@ Public Class GalassiaTests
     Sub UnPianetaSiApreConNomeDatiEImmagine()
         Gioca(Sub(g) Forms.Form3.Button5.PerformClick(),
               Sub(f6)
-                  Assert.StartsWith("GEOLANDIA - " & Forms.Form3.NomeStella(Forms.Form3.OriginStar) & " 1", Forms.Form6.Label1.Text)
+                  Assert.StartsWith(If(Forms.Form3.GruppoStellare = 0, "FAVOLOSIA", "GEOLANDIA") & " - " & Forms.Form3.NomeStella(Forms.Form3.OriginStar) & " 1", Forms.Form6.Label1.Text)
                   Assert.Contains("POPULATION: 80", Forms.Form6.Label2.Text)
                   Assert.NotNull(Forms.Form6.PictureBox1.Image)
                   Assert.Equal(Forms.Form3.OriginStar * 4, Forms.Form3.IxPianeta)
